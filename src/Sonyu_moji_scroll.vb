@@ -1,0 +1,45 @@
+Public Class Sonyu_moji_scroll
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim hyouji As String
+        Dim hou As String
+        Dim ugokikata As String
+        ' ugokikata1 and houkou1 start checked, and each set shares one group box, so one branch
+        ' below always assigns.
+        If Me.ugokikata1.Checked = True Then
+            ugokikata = "scroll"
+        ElseIf Me.ugokikata2.Checked = True Then
+            ugokikata = "slide"
+        ElseIf Me.ugokikata3.Checked = True Then
+            ugokikata = "alternate"
+        End If
+        If Me.houkou1.Checked = True Then
+            hou = "left"
+        ElseIf Me.houkou2.Checked = True Then
+            hou = "right"
+        ElseIf Me.houkou3.Checked = True Then
+            hou = "up"
+        ElseIf Me.houkou4.Checked = True Then
+            hou = "down"
+        End If
+        ' Chr(34) supplies the quotes; the defaults give behavior="scroll" direction="left"
+        ' loop="0".
+        hyouji = "<marquee behavior=" & Chr(34) & ugokikata & Chr(34) & _
+        " direction=" & Chr(34) & hou & Chr(34) & " loop=" & Chr(34) & _
+        Me.kaisu.Value & Chr(34) & ">" & Me.hyoji.Text & "</marquee>"
+        main.TextBox1.SelectedText = hyouji.ToString
+        main.TextBox1.Modified = True
+        main.henkozumi.Visible = True
+        Me.Close()
+    End Sub
+
+    Private Sub Sonyu_moji_scroll_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mugen.CheckedChanged
+        Me.kaisu.Enabled = Not Me.mugen.Checked
+        ' Every toggle resets kaisu to 0, so unchecking mugen also starts the count at 0.
+        Me.kaisu.Value = 0
+    End Sub
+
+End Class

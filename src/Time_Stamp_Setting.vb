@@ -1,0 +1,36 @@
+' ダイアログクラス
+
+Public Class Time_Stamp_Setting
+    ' タイムスタンプの設定
+
+    ' [Load event]
+    Private Sub Time_Stamp_Setting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' This text is the path that both buttons pass to SetCreationTime and SetLastWriteTime.
+        file.Text = main.filetitle.Text
+        hint.SetToolTip(file, file.Text)
+        ' ツールチップ設定のチェック
+        If My.Settings.ツールチップ非表示 = 1 Then
+            ' Turning off Active hides every tooltip on this form, including the path one set
+            ' above.
+            hint.Active = False
+        End If
+    End Sub
+
+    ' [Click event]
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' 作成日時の設定
+        System.IO.File.SetCreationTime(file.Text, sakuseidata.Value)
+    End Sub
+
+    ' [Click event]
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' 更新日時の設定
+        System.IO.File.SetLastWriteTime(file.Text, koushindata.Value)
+    End Sub
+
+    ' [Click event]
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' 閉じる
+        Me.Close()
+    End Sub
+End Class
