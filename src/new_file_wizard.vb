@@ -30,7 +30,7 @@ Public Class new_file_wizard
                 ' list holds full paths, which are opened directly later.
                 Dim currentDirectory As String = IO.Directory.GetCurrentDirectory
                 Dim files() As String = _
-                    IO.Directory.GetFiles("" & currentDirectory & "\template", "*.tem", _
+                    IO.Directory.GetFiles(IO.Path.Combine(currentDirectory, "template"), "*.tem", _
                     IO.SearchOption.AllDirectories)
 
                 use_template_listbox.Items.AddRange(files)
@@ -146,7 +146,7 @@ pagetobi:
             Try
                 Dim currentDirectory As String = IO.Directory.GetCurrentDirectory
                 Dim files() As String = _
-                    IO.Directory.GetFiles("" & currentDirectory & "\template", "*.tem", _
+                    IO.Directory.GetFiles(IO.Path.Combine(currentDirectory, "template"), "*.tem", _
                     IO.SearchOption.AllDirectories)
 
                 use_template_listbox.Items.AddRange(files)

@@ -6,7 +6,7 @@ Public Class template
             ' Subfolders are searched too, and full paths are stored as items, which open and
             ' delete use directly as file names. The folder is taken from the current working
             ' directory.
-            Dim strFiles As String() = IO.Directory.GetFiles("" & dirpath & "\template", "*.tem", IO.SearchOption.AllDirectories)
+            Dim strFiles As String() = IO.Directory.GetFiles(IO.Path.Combine(dirpath, "template"), "*.tem", IO.SearchOption.AllDirectories)
             ListBox1.Items.AddRange(strFiles)
         Catch ex As Exception
             Dim dirpath = IO.Directory.GetCurrentDirectory
