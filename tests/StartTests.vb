@@ -4,7 +4,7 @@ Public Class StartTests
     Public Sub StartsWithMainAsItsMainFormAppliesSettingsAndShowsTheWizard()
         Dim settings = html_tag_editor.My.MySettings.Default
         Dim saved = MakeFile("start.html", "")
-        Dim temp = MakeFile("temp\temp.html", "old preview")
+        Dim temp = MakeFile("temp/temp.html", "old preview")
         Dim app = html_tag_editor.My.MyProject.Application
         settings.メニュー描画スタイル = 1
         settings.ツールバー描画スタイル = 2
