@@ -14,7 +14,7 @@ Friend Module Ui
 
     Private invoker As Control
     Private ReadOnly steps As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
-    Private timer As Windows.Forms.Timer
+    Private ReadOnly timers As New List(Of Windows.Forms.Timer)
     Private failure As Exception
 
     ''' <summary>The program's main window, its default instance, shown.</summary>
@@ -70,7 +70,7 @@ Friend Module Ui
                     Dim dialog = Field(f, "owner")
                     CType(Field(dialog, "fileNameComboBox"), ComboBox).Text = fileName
                     CType(Field(dialog, "openSaveButton"), Button).PerformClick()
-                End Sub)
+                            End Sub)
     End Sub
 
     ''' <summary>A file in the run folder with this text in Shift_JIS.</summary>
@@ -129,11 +129,14 @@ Friend Module Ui
 
     Private Sub Enqueue(match As Func(Of Form, Boolean), act As Action(Of Form))
         steps.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(match, act))
-        If timer Is Nothing Then
-            timer = New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler timer.Tick, AddressOf Tick
-            timer.Start()
-        End If
+        If timers.Count = 0 Then StartTimer()
+    End Sub
+
+    Private Sub StartTimer()
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, AddressOf Tick
+        timers.Add(timer)
+        timer.Start()
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
@@ -142,15 +145,20 @@ Friend Module Ui
         Dim form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso head.Key(f))
         If form Is Nothing Then Return
         steps.Dequeue()
-        ' Run outside the tick: a timer does not tick again while its handler waits on a dialog.
-        form.BeginInvoke(New MethodInvoker(Sub()
-                                                Try
-                                                    head.Value.Invoke(form)
-                                                Catch ex As Exception
-                                                    If failure Is Nothing Then failure = ex
-                                                    form.Close()
-                                                End Try
-                                            End Sub))
+        ' Act from a timer of its own: a timer does not tick again while its handler waits on a
+        ' dialog, and this one has to go on answering the dialogs that the step opens.
+        Dim once As New Windows.Forms.Timer With {.Interval = 1}
+        timers.Add(once)
+        AddHandler once.Tick, Sub()
+                                  once.Stop()
+                                  Try
+                                      head.Value.Invoke(form)
+                                  Catch ex As Exception
+                                      If failure Is Nothing Then failure = ex
+                                      form.Close()
+                                  End Try
+                              End Sub
+        once.Start()
     End Sub
 
     Private Sub Guard(action As Action)
@@ -159,10 +167,10 @@ Friend Module Ui
         Catch ex As Exception
             If failure Is Nothing Then failure = If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)
         End Try
-        If timer IsNot Nothing Then
+        For Each timer In timers
             timer.Dispose()
-            timer = Nothing
-        End If
+        Next
+        timers.Clear()
     End Sub
 
     Private Sub Finish()
