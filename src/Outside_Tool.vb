@@ -33,7 +33,7 @@ Public Class Outside_Tool
     Private Sub sansho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sansho1.Click, sansho2.Click, sansho3.Click, sansho4.Click, sansho5.Click
         Dim ofd As New OpenFileDialog
         ofd.Title = "外部ツールの指定"
-        ofd.Filter = "プログラム(*.exe)|*.exe|すべてのファイル(*.*)|*.*"
+        ofd.Filter = "すべてのファイル(*.*)|*.*"
         ofd.CheckFileExists = True
         ofd.CheckPathExists = True
         If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -93,7 +93,7 @@ Public Class RakuRakuHenkan
 
             ' The header goes at offset 0, before any of the page's own markup. Each Boolean is
             ' joined as the text "True" or "False".
-            newText4 = Text.Insert(0, "<hta:application" & vbCrLf & _
+            newText4 = ("<hta:application" & vbCrLf & _
                                    "applicationname=""" & namae.Text & """" & vbCrLf & _
                                    "icon=""" & icon_pas.Text & """" & vbCrLf & _
                                    "version=""" & MaskedTextBox1.Text & """" & vbCrLf & _
@@ -110,12 +110,10 @@ Public Class RakuRakuHenkan
                                    "maximizeButton=""" & _7.Checked & """" & vbCrLf & _
                                    "minimizeButton=""" & _8.Checked & """" & vbCrLf & _
                                    """""/>")
-            ' Replace from position 1 changes at most 8 occurrences of "True", and likewise
-            ' "False" below. The header comes first, so the eight checkbox values are normally the
-            ' ones changed and the page body keeps its own text. A name or icon path containing
-            ' "True" or "False" uses up one of the eight.
+            ' The eight checkbox values are replaced in the header alone, so the page body keeps its
+            ' own text. A name or icon path containing "True" or "False" is replaced too.
             newText = Replace(newText4, "True", "yes", 1, 8)
-            newText2 = Replace(newText, "False", "no", 1, 8)
+            newText2 = Text.Insert(0, Replace(newText, "False", "no", 1, 8))
 
             Dim SR2 As New StreamWriter(HTA_save_Dialog.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
             SR2.Write(newText2)

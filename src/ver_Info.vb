@@ -1,7 +1,6 @@
 Public Class ver_Info
 
     Private Sub ver_Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        seihinmei.Text = My.Application.Info.ProductName
         version.Text = "バージョン " & My.Application.Info.Version.ToString
         shiyosha.Text = My.Settings.使用者
     End Sub

@@ -25,20 +25,26 @@ Public Class StartTests
                                        Assert.Equal(14, CInt(shown.TextBox1.Font.Size))
                                        wizard.cansel.PerformClick()
                                    End Sub)
-                               ' Closing with changes: Yes saves to the named file, removes temp.html and ends.
+                               ' Exit with changes: Cancel stays; Yes saves to the named file, removes temp.html and ends.
                                Expect(Of html_tag_editor.main)(
                                    Sub(form)
                                        form.TextBox1.Text = "<p>saved at exit</p>"
                                        form.TextBox1.Modified = True
                                        form.filetitle.Text = saved
+                                       ExpectMessage(DialogResult.Cancel)
+                                       form.終了XToolStripMenuItem1.PerformClick()
+                                       ExpectMessage(DialogResult.Cancel)
+                                       form.Close()
+                                       Assert.True(form.Visible)
+                                       ExpectMessage(DialogResult.Yes)
                                        form.Close()
                                    End Sub)
-                               ExpectMessage(DialogResult.Yes)
                                app.Run(New String() {})
                            End Sub)
         Finally
             settings.Reset()
         End Try
+        Assert.Equal(0, settings.ウィザード表示可否)
         Assert.NotNull(shown)
         Assert.Equal("<p>saved at exit</p>", ReadFile(saved))
         Assert.False(File.Exists(temp))
