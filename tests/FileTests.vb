@@ -148,6 +148,10 @@ Public Class FileTests
         wizard.go.PerformClick()
         wizard.title_inputbox.Text = "題名"
         wizard.go.PerformClick()
+        Dim heard As String = Nothing
+        ExpectMessage(DialogResult.OK, Sub(text) heard = text)
+        wizard.go.PerformClick()
+        Assert.Equal("ファイルの保存先を直接入力するかディレクトリを参照して指定して下さい。", heard)
         wizard.savepas_inputbox.Text = target
         wizard.go.PerformClick()
     End Sub

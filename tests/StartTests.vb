@@ -28,6 +28,12 @@ Public Class StartTests
                                ' Exit with changes: Cancel stays; Yes saves to the named file, removes temp.html and ends.
                                Expect(Of html_tag_editor.main)(
                                    Sub(form)
+                                       Expect(Of html_tag_editor.Sonyu_Comment)(Sub(dialog)
+                                                                                   dialog.TextBox1.Text = "started"
+                                                                                   dialog.Button1.PerformClick()
+                                                                               End Sub)
+                                       form.コメントToolStripMenuItem1.PerformClick()
+                                       Assert.Equal("<!-- started -->", form.TextBox1.Text)
                                        form.TextBox1.Text = "<p>saved at exit</p>"
                                        form.TextBox1.Modified = True
                                        form.filetitle.Text = saved
