@@ -4,7 +4,7 @@ Option Explicit On
 
 Namespace My
 
-    'メモ: このファイルは自動生成されました。直接変更しないでください。
+    'The program starts here: its main form is the default instance main, which the dialogs write into.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
