@@ -54,7 +54,7 @@ Friend Module Ui
         Enqueue(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
-    ''' <summary>Answers the next message box with the button of that result; returns its text through seen.</summary>
+    ''' <summary>Answers the next message box with that result; hands its text to seen.</summary>
     Friend Sub ExpectMessage(answer As DialogResult, Optional seen As Action(Of String) = Nothing)
         Enqueue(Function(f) f.GetType().Name = "MessageBoxForm",
                 Sub(f)

@@ -9,4 +9,5 @@ runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.
 export HOME=$(mktemp -d) MONO_IOMAP=all PATH="$root/stubs:$PATH" LD_LIBRARY_PATH="$root/stubs${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export HTMLTAG_STUB_LOG="$HOME/stubs.log" MONO_HELP_VIEWER=true
 cd "$root/tests/bin/Debug/net48"
-mono "$runner" htmltageditor.Tests.dll -noappdomain "$@"
+# A dialog that no test answers would wait for ever: stop the run instead.
+timeout 1200 mono "$runner" htmltageditor.Tests.dll -noappdomain "$@"
