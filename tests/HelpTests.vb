@@ -14,10 +14,7 @@ Public Class HelpTests
                     Main.内容CToolStripMenuItem1.PerformClick()
                     Main.ヘルプLToolStripButton.PerformClick()
                 End Sub)
-            Dim waited = Stopwatch.StartNew()
-            While (Not File.Exists(seen) OrElse File.ReadAllLines(seen).Length < 2) AndAlso waited.ElapsedMilliseconds < 5000
-                Threading.Thread.Sleep(50)
-            End While
+            WaitFor(Function() File.Exists(seen) AndAlso File.ReadAllLines(seen).Length >= 2)
         Finally
             Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", before)
         End Try

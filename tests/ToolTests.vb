@@ -35,10 +35,7 @@ Public Class ToolTests
 
     ''' <summary>The stand-ins' reports, once a started one has written them.</summary>
     Private Shared Function Wait() As String
-        Dim waited = Stopwatch.StartNew()
-        While Not File.Exists(StubLog) AndAlso waited.ElapsedMilliseconds < 5000
-            Threading.Thread.Sleep(50)
-        End While
+        WaitFor(Function() File.Exists(StubLog))
         Threading.Thread.Sleep(100)
         Return TakeStubLog()
     End Function
@@ -118,17 +115,19 @@ Public Class ToolTests
     <Fact>
     Public Sub StartsTheCompanionProgramsWhenSetToRunThemOutside()
         TakeStubLog()
+        Dim traces As String = Nothing
         Run(Sub()
                 Main.外部アプリケーションとして起動するToolStripMenuItem.PerformClick()
                 Try
                     Assert.True(Main.外部アプリケーションとして起動するToolStripMenuItem.Checked)
                     Main.ブラウザーの痕跡削除ToolStripMenuItem.PerformClick()
-                    Wait()
+                    traces = Wait()
                     Main.らくらくHTA変換ToolStripMenuItem.PerformClick()
                 Finally
                     Main.外部アプリケーションとして起動するToolStripMenuItem.PerformClick()
                 End Try
             End Sub)
+        Assert.Equal("ブラウザーの痕跡削除.exe stand-in: started " & vbLf, traces)
         Assert.Equal("らくらくHTA変換.exe stand-in: started " & vbLf, Wait())
     End Sub
 

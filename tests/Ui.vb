@@ -92,6 +92,14 @@ Friend Module Ui
         Return text
     End Function
 
+    ''' <summary>Waits up to five seconds for what a started program does.</summary>
+    Friend Sub WaitFor(condition As Func(Of Boolean))
+        Dim waited = Stopwatch.StartNew()
+        While Not condition() AndAlso waited.ElapsedMilliseconds < 5000
+            Thread.Sleep(50)
+        End While
+    End Sub
+
     Friend Function Field(target As Object, name As String) As Object
         Dim type = target.GetType()
         Do
