@@ -1,5 +1,6 @@
 Imports System.Net
 
+<Collection("Ui")>
 Public Class FileTests
 
     <Fact>

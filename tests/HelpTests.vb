@@ -1,5 +1,6 @@
 Imports html_tag_editor
 
+<Collection("Ui")>
 Public Class HelpTests
 
     <Fact>

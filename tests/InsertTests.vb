@@ -1,5 +1,6 @@
 Imports html_tag_editor
 
+<Collection("Ui")>
 Public Class InsertTests
 
     ''' <summary>Opens a dialog from the menu with an empty editor; fill ends with its OK. Returns the editor's text.</summary>

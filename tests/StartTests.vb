@@ -1,3 +1,4 @@
+<Collection("Ui")>
 Public Class StartTests
 
     <Fact>

@@ -1,5 +1,6 @@
 Imports html_tag_editor
 
+<Collection("Ui")>
 Public Class ToolTests
 
     Private Shared ReadOnly Settings As html_tag_editor.My.MySettings = html_tag_editor.My.MySettings.Default

@@ -4,6 +4,22 @@ Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>Every test class is in this collection, so that its fixture ends the UI after the last test.</summary>
+<CollectionDefinition("Ui")>
+Public Class UiCollection
+    Implements ICollectionFixture(Of UiSession)
+End Class
+
+''' <summary>Disposes the forms left open, so that no finalizer disposes them at exit (under Mono that
+''' can fail on a font already finalized, and the runner then ends with an error).</summary>
+Public Class UiSession
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Close()
+    End Sub
+End Class
+
 ''' <summary>
 ''' Runs each test's steps on one UI thread, in a run folder of its own (temp\ and template\ as
 ''' the program expects), and answers the dialogs that the program opens, in the order expected.
@@ -118,6 +134,15 @@ Friend Module Ui
         Directory.CreateDirectory(Path.Combine(RunFolder, "temp"))
         Directory.CreateDirectory(Path.Combine(RunFolder, "template"))
         Environment.CurrentDirectory = RunFolder
+    End Sub
+
+    Friend Sub Close()
+        If invoker Is Nothing Then Return
+        invoker.Invoke(New MethodInvoker(Sub()
+                                             For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                 form.Dispose()
+                                             Next
+                                         End Sub))
     End Sub
 
     Private Sub Start()
