@@ -91,8 +91,8 @@ Public Class RakuRakuHenkan
             Dim newText3 As String
             Dim newText4 As String
 
-            ' The header goes at offset 0, before any of the page's own markup. Each Boolean is
-            ' joined as the text "True" or "False".
+            ' The header goes at offset 0 (inserted below), before any of the page's own markup.
+            ' Each Boolean is joined as the text "True" or "False".
             newText4 = ("<hta:application" & vbCrLf & _
                                    "applicationname=""" & namae.Text & """" & vbCrLf & _
                                    "icon=""" & icon_pas.Text & """" & vbCrLf & _
@@ -110,8 +110,8 @@ Public Class RakuRakuHenkan
                                    "maximizeButton=""" & _7.Checked & """" & vbCrLf & _
                                    "minimizeButton=""" & _8.Checked & """" & vbCrLf & _
                                    """""/>")
-            ' The eight checkbox values are replaced in the header alone, so the page body keeps its
-            ' own text. A name or icon path containing "True" or "False" is replaced too.
+            ' At most 8 of each are replaced, in the header alone, so the page body keeps its own
+            ' text. A name or icon path containing "True" or "False" uses up one of the eight.
             newText = Replace(newText4, "True", "yes", 1, 8)
             newText2 = Text.Insert(0, Replace(newText, "False", "no", 1, 8))
 

@@ -86,7 +86,7 @@ Friend Module Ui
                     Dim dialog = Field(f, "owner")
                     CType(Field(dialog, "fileNameComboBox"), ComboBox).Text = fileName
                     CType(Field(dialog, "openSaveButton"), Button).PerformClick()
-                            End Sub)
+                End Sub)
     End Sub
 
     ''' <summary>A file in the run folder with this text in Shift_JIS.</summary>
