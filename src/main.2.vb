@@ -146,6 +146,7 @@ Partial Public Class main
                     sw.Close()
                     filetitle.Text = sfd.FileName
                     TextBox1.Modified = False
+                    henkozumi.Visible = False
                 End If
             End If
         Catch ex As Exception

@@ -91,6 +91,7 @@ Partial Public Class main
                     ' straight to that file.
                     Me.filetitle.Text = sdlg.FileName
                     Me.TextBox1.Modified = False
+                    Me.henkozumi.Visible = False
                 End If
             End If
         Catch ex As Exception
@@ -680,12 +681,14 @@ Partial Public Class main
         ' Modified is set so the inserted rule counts as an unsaved change.
         Me.TextBox1.SelectedText = temp.ToString
         Me.TextBox1.Modified = True
+        Me.henkozumi.Visible = True
     End Sub
 
     Private Sub 強制改行ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 強制改行ToolStripMenuItem1.Click
         Dim temp = "<br>"
         Me.TextBox1.SelectedText = temp.ToString
         Me.TextBox1.Modified = True
+        Me.henkozumi.Visible = True
     End Sub
 
     Private Sub 段落ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 段落ToolStripMenuItem1.Click

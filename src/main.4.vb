@@ -349,12 +349,14 @@ Partial Public Class main
         Dim namae As String = "<hr>"
         TextBox1.SelectedText = namae.ToString
         TextBox1.Modified = True
+        henkozumi.Visible = True
     End Sub
 
     Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         Dim namae As String = "<br>"
         TextBox1.SelectedText = namae.ToString
         TextBox1.Modified = True
+        henkozumi.Visible = True
     End Sub
 
     Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click

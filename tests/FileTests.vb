@@ -81,6 +81,18 @@ Public Class FileTests
                 Main.名前を付けて保存AToolStripMenuItem1.PerformClick()
                 Assert.Equal("<p>上書き</p>", ReadFile(other))
                 Assert.Equal(other, Main.filetitle.Text)
+
+                For Each save As ToolStripItem In {Main.上書き保存SToolStripButton, Main.上書き保存SToolStripMenuItem1}
+                    Dim untitled = Path.Combine(RunFolder, save.Name & ".html")
+                    Main.filetitle.Text = "無題"
+                    Main.TextBox1.Modified = True
+                    Main.henkozumi.Visible = True
+                    ExpectFile(untitled)
+                    save.PerformClick()
+                    Assert.Equal("<p>上書き</p>", ReadFile(untitled))
+                    Assert.Equal(untitled, Main.filetitle.Text)
+                    Assert.False(Main.henkozumi.Visible)
+                Next
             End Sub)
     End Sub
 

@@ -42,9 +42,12 @@ Public Class InsertTests
         Dim text = MakeFile("pre.txt", "一行目")
         Dim code = MakeFile("code.txt", "Dim x = 1")
         Run(Sub()
-                Main.横罫線ToolStripMenuItem1.PerformClick()
-                Main.強制改行ToolStripMenuItem1.PerformClick()
-                Assert.Equal("<hr><br>", Main.TextBox1.Text)
+                For Each item In {Main.横罫線ToolStripMenuItem1, Main.強制改行ToolStripMenuItem1, Main.ToolStripMenuItem31, Main.ToolStripMenuItem32}
+                    Main.henkozumi.Visible = False
+                    item.PerformClick()
+                    Assert.True(Main.henkozumi.Visible)
+                Next
+                Assert.Equal("<hr><br><hr><br>", Main.TextBox1.Text)
                 Assert.True(Main.TextBox1.Modified)
                 Assert.Equal("<p>段落</p>", Insert(Main.段落ToolStripMenuItem1,
                     Typed(Of Sonyu_danrak)(Function(f) f.danrak, "段落", Function(f) f.Button1)))
