@@ -109,7 +109,7 @@ Public Class RakuRakuHenkan
                                    "singleInstance=""" & _6.Checked & """" & vbCrLf & _
                                    "maximizeButton=""" & _7.Checked & """" & vbCrLf & _
                                    "minimizeButton=""" & _8.Checked & """" & vbCrLf & _
-                                   """""/>")
+                                   "/>")
             ' At most 8 of each are replaced, in the header alone, so the page body keeps its own
             ' text. A name or icon path containing "True" or "False" uses up one of the eight.
             newText = Replace(newText4, "True", "yes", 1, 8)

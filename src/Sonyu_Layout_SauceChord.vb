@@ -48,8 +48,9 @@ Public Class Sonyu_Layout_SauceChord
         '<CODE>
         Dim a As String
         ' Each tag gets its own line, so x=1 becomes five lines: <pre>, <code>, x=1, </code>,
-        ' </pre>. Empty text still leaves a blank line between the tags.
-        a = "<pre>" + vbCrLf + "<code>" + vbCrLf + TextBox1.Text + vbCrLf + "</code>" + vbCrLf + "</pre>"
+        ' </pre>. Empty text still leaves a blank line between the tags. &, < and > in the code
+        ' are written as entities, so the browser shows them instead of reading them as markup.
+        a = "<pre>" + vbCrLf + "<code>" + vbCrLf + TextBox1.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") + vbCrLf + "</code>" + vbCrLf + "</pre>"
         '挿入
         main.TextBox1.SelectedText = a.ToString
         '変更済みフラグ管理

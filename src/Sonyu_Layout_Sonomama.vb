@@ -5,8 +5,8 @@ Public Class Sonyu_Layout_Sonomama
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
 
         ' The CRLFs put the pre tags on their own lines; empty text still gives an empty pre
-        ' block.
-        Dim MAsage As String = "<pre>" + vbCrLf + TextBox1.Text + vbCrLf _
+        ' block. &, < and > are written as entities, so the text shows as it is typed.
+        Dim MAsage As String = "<pre>" + vbCrLf + TextBox1.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") + vbCrLf _
                 + "</pre>"
         main.TextBox1.SelectedText = MAsage.ToString
         main.TextBox1.Modified = True

@@ -28,6 +28,7 @@ Public Class Sonyu_moji_font
         For Each family As FontFamily In family_list
             shiyofont.Items.Add(family.Name)
         Next
+        icol.Dispose()
 
         Me.Cursor = Cursors.Default
     End Sub

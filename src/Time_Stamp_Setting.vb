@@ -19,13 +19,22 @@ Public Class Time_Stamp_Setting
     ' [Click event]
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' 作成日時の設定
-        System.IO.File.SetCreationTime(file.Text, sakuseidata.Value)
+        Try
+            System.IO.File.SetCreationTime(file.Text, sakuseidata.Value)
+        Catch ex As Exception
+            ' A file gone, read-only or locked since it was opened is reported, not thrown.
+            MessageBox.Show("タイムスタンプの設定に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ' [Click event]
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' 更新日時の設定
-        System.IO.File.SetLastWriteTime(file.Text, koushindata.Value)
+        Try
+            System.IO.File.SetLastWriteTime(file.Text, koushindata.Value)
+        Catch ex As Exception
+            MessageBox.Show("タイムスタンプの設定に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ' [Click event]

@@ -96,11 +96,17 @@ pagetobi:
                 MessageBox.Show("ファイルの保存先を直接入力するかディレクトリを参照して指定して下さい。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
 
-                ' False overwrites any existing file rather than appending.
-                Dim sw As New System.IO.StreamWriter( _
-                savepas_inputbox.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
-                sw.Write(file_textbox.Text)
-                sw.Close()
+                ' False overwrites any existing file rather than appending. A path that can't be
+                ' written is reported, and the wizard stays on this step.
+                Try
+                    Dim sw As New System.IO.StreamWriter( _
+                    savepas_inputbox.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
+                    sw.Write(file_textbox.Text)
+                    sw.Close()
+                Catch ex As Exception
+                    MessageBox.Show("指定されたパスには保存できません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End Try
 
                 ' Reading the file back makes the editor show exactly what was saved in Shift_JIS.
                 Dim sr As New System.IO.StreamReader( _
@@ -170,6 +176,8 @@ tobi3:
 
     Private Sub notemplate_checkbox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notemplate_checkbox.CheckedChanged
         If Me.notemplate_checkbox.Checked Then
+            ' The selection goes too, so that no template is used.
+            use_template_listbox.ClearSelected()
             use_template_listbox.Enabled = False
         Else
             use_template_listbox.Enabled = True

@@ -213,22 +213,27 @@ Public Class Optio
                     ' each one ends.
                     Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 8")
                     p.WaitForExit()
+                    p.Dispose()
                 End If
                 If koumoku.GetItemChecked(1) Then
                     Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 32")
                     p.WaitForExit()
+                    p.Dispose()
                 End If
                 If koumoku.GetItemChecked(2) Then
                     Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 16")
                     p.WaitForExit()
+                    p.Dispose()
                 End If
                 If koumoku.GetItemChecked(3) Then
                     Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 2")
                     p.WaitForExit()
+                    p.Dispose()
                 End If
                 If koumoku.GetItemChecked(4) Then
                     Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 1")
                     p.WaitForExit()
+                    p.Dispose()
                 End If
                 MessageBox.Show("ブラウザーの痕跡削除が完了しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If

@@ -21,18 +21,19 @@ Public Class sauce
             url.Focus()
         Else
             Try
-                Dim myWC As New System.Net.WebClient()
                 Dim source, siteUrl As String
                 siteUrl = url.Text
-                Dim stream As IO.Stream = myWC.OpenRead(siteUrl)
-                ' encode.Text can also be typed by hand; an unknown encoding name makes
-                ' GetEncoding throw, and that is reported as a failed fetch.
-                Dim reader As New IO.StreamReader(stream, System.Text.Encoding.GetEncoding(encode.Text))
+                ' The client and its stream are released when the read fails too.
+                Using myWC As New System.Net.WebClient(), stream As IO.Stream = myWC.OpenRead(siteUrl)
+                    ' encode.Text can also be typed by hand; an unknown encoding name makes
+                    ' GetEncoding throw, and that is reported as a failed fetch.
+                    Dim reader As New IO.StreamReader(stream, System.Text.Encoding.GetEncoding(encode.Text))
 
-                source = reader.ReadToEnd()
+                    source = reader.ReadToEnd()
 
-                reader.Close()
-                stream.Close()
+                    reader.Close()
+                    stream.Close()
+                End Using
 
                 ' When checked, the page replaces the whole document; otherwise it replaces the
                 ' selection, or goes in at the caret.

@@ -25,8 +25,8 @@ Public Class template
         Try
             Dim Text As String
             ' Reads as Shift-JIS, the same encoding template_save writes with. With nothing
-            ' selected SelectedItem is Nothing, the catch swallows the error and the dialog stays
-            ' open.
+            ' selected SelectedItem is Nothing, the catch passes over the error and the dialog
+            ' stays open; a selected template that can't be read is reported.
             Dim Reader As New System.IO.StreamReader(ListBox1.SelectedItem.ToString, System.Text.Encoding.GetEncoding("shift_jis"))
             Text = Reader.ReadToEnd
             My.Forms.main.TextBox1.Modified = True
@@ -35,6 +35,7 @@ Public Class template
             Reader.Close()
             Me.Close()
         Catch ex As Exception
+            If ListBox1.SelectedItem IsNot Nothing Then MessageBox.Show("テンプレートを開けませんでした。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -64,6 +65,8 @@ Public Class template
             End If
         Catch ex1 As UnauthorizedAccessException
             MessageBox.Show("削除に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Catch ex2 As IO.IOException
+            MessageBox.Show("削除に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
         End Try
     End Sub
@@ -79,6 +82,7 @@ Public Class template
             Reader.Close()
             Me.Close()
         Catch ex As Exception
+            If ListBox1.SelectedItem IsNot Nothing Then MessageBox.Show("テンプレートを開けませんでした。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class

@@ -39,8 +39,8 @@ Public Class InsertTests
 
     <Fact>
     Public Sub InsertsLayoutAlsoFromFiles()
-        Dim text = MakeFile("pre.txt", "一行目")
-        Dim code = MakeFile("code.txt", "Dim x = 1")
+        Dim text = MakeFile("pre.txt", "一行目 <b>")
+        Dim code = MakeFile("code.txt", "s = ""<p>"" & t")
         Run(Sub()
                 For Each item In {Main.横罫線ToolStripMenuItem1, Main.強制改行ToolStripMenuItem1, Main.ToolStripMenuItem31, Main.ToolStripMenuItem32}
                     Main.henkozumi.Visible = False
@@ -51,13 +51,13 @@ Public Class InsertTests
                 Assert.True(Main.TextBox1.Modified)
                 Assert.Equal("<p>段落</p>", Insert(Main.段落ToolStripMenuItem1,
                     Typed(Of Sonyu_danrak)(Function(f) f.danrak, "段落", Function(f) f.Button1)))
-                Assert.Equal("<pre>" & vbCrLf & "一行目" & vbCrLf & "</pre>", Insert(Of Sonyu_Layout_Sonomama)(Main.文をそのまま表示ToolStripMenuItem,
+                Assert.Equal("<pre>" & vbCrLf & "一行目 &lt;b&gt;" & vbCrLf & "</pre>", Insert(Of Sonyu_Layout_Sonomama)(Main.文をそのまま表示ToolStripMenuItem,
                     Sub(f)
                         ExpectFile(text)
                         f.Button1.PerformClick()
                         f.ok.PerformClick()
                     End Sub))
-                Assert.Equal("<pre>" & vbCrLf & "<code>" & vbCrLf & "Dim x = 1" & vbCrLf & "</code>" & vbCrLf & "</pre>", Insert(Of Sonyu_Layout_SauceChord)(Main.ToolStripMenuItem22,
+                Assert.Equal("<pre>" & vbCrLf & "<code>" & vbCrLf & "s = ""&lt;p&gt;"" &amp; t" & vbCrLf & "</code>" & vbCrLf & "</pre>", Insert(Of Sonyu_Layout_SauceChord)(Main.ToolStripMenuItem22,
                     Sub(f)
                         ExpectFile(code)
                         f.Button1.PerformClick()

@@ -160,7 +160,7 @@ Public Class ToolTests
                      "border=""thick""" & vbCrLf & "borderStyle=""normal""" & vbCrLf & "windowState=""normal""" & vbCrLf & "scroll=""yes""" & vbCrLf &
                      "caption=""yes""" & vbCrLf & "contextMenu=""no""" & vbCrLf & "innerBorder=""no""" & vbCrLf & "navigable=""yes""" & vbCrLf &
                      "showInTaskBar=""yes""" & vbCrLf & "singleInstance=""no""" & vbCrLf & "maximizeButton=""yes""" & vbCrLf & "minimizeButton=""yes""" & vbCrLf &
-                     """""/><p>True or False</p>", ReadFile(hta))
+                     "/><p>True or False</p>", ReadFile(hta))
     End Sub
 
     <Fact>
@@ -168,6 +168,7 @@ Public Class ToolTests
         Dim page = MakeFile("info.html", "12345")
         Dim stamp As New DateTime(2020, 1, 2, 3, 4, 5)
         Run(Sub()
+                Dim heard As String = Nothing
                 Main.filetitle.Text = page
                 Expect(Of File_Information)(
                     Sub(f)
@@ -177,6 +178,11 @@ Public Class ToolTests
                                                           Assert.Equal(page, t.file.Text)
                                                           t.koushindata.Value = stamp
                                                           t.Button2.PerformClick()
+                                                          File.Move(page, page & ".gone")
+                                                          ExpectMessage(DialogResult.OK, Sub(text) heard = text)
+                                                          t.Button1.PerformClick()
+                                                          Assert.Equal("タイムスタンプの設定に失敗しました。", heard)
+                                                          File.Move(page & ".gone", page)
                                                           t.Button3.PerformClick()
                                                       End Sub)
                         f.Button1.PerformClick()
@@ -186,7 +192,6 @@ Public Class ToolTests
                 Assert.Equal(stamp, File.GetLastWriteTime(page))
 
                 Main.filetitle.Text = "無題"
-                Dim heard As String = Nothing
                 Expect(Of File_Information)(
                     Sub(f)
                         Assert.Equal("(未保存)", f.file_size.Text)
