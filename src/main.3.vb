@@ -5,62 +5,67 @@ Partial Public Class main
 
     '新規作成ボタンクリック時の処理
     Private Sub 新規作成NToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成NToolStripButton.Click
-        ' Only a user edit or an explicit assignment of True sets Modified. Unchanged text skips
-        ' the prompt and clears the editor directly.
-        If TextBox1.Modified = True Then
-            Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
-            If n = DialogResult.Yes Then
-                If Me.filetitle.Text <> "無題" Then
-                    Dim writer As IO.StreamWriter
-                    ' The existing file is overwritten, not appended, in Shift_JIS. Characters
-                    ' with no Shift_JIS form are written as substitutes, not as typed.
-                    writer = New IO.StreamWriter(Me.filetitle.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
-                    writer.Write(Me.TextBox1.Text)
-                    writer.Close()
-                    ' The text is cleared first and the changed marker is hidden explicitly after
-                    ' Modified is reset. The TextChanged raised by the clear ran while Modified
-                    ' was still True.
-                    Me.TextBox1.Text = ""
-                    Me.filetitle.Text = "無題"
-                    TextBox1.Modified = False
-                    Me.henkozumi.Visible = False
-                Else
-                    Dim sdlg As New SaveFileDialog
-                    sdlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
-                    sdlg.CreatePrompt = False
-                    sdlg.OverwritePrompt = True
-                    sdlg.CheckPathExists = True
-                    sdlg.AddExtension = True
-                    ' Cancelling the save dialog leaves the text and Modified untouched, so the
-                    ' new-document request is abandoned.
-                    If sdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+        Try
+            ' Only a user edit or an explicit assignment of True sets Modified. Unchanged text skips
+            ' the prompt and clears the editor directly.
+            If TextBox1.Modified = True Then
+                Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                If n = DialogResult.Yes Then
+                    If Me.filetitle.Text <> "無題" Then
                         Dim writer As IO.StreamWriter
-                        writer = New IO.StreamWriter(sdlg.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
+                        ' The existing file is overwritten, not appended, in Shift_JIS. Characters
+                        ' with no Shift_JIS form are written as substitutes, not as typed.
+                        writer = New IO.StreamWriter(Me.filetitle.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
                         writer.Write(Me.TextBox1.Text)
                         writer.Close()
-                        sdlg.Dispose()
-                        Me.filetitle.Text = sdlg.FileName
+                        ' The text is cleared first and the changed marker is hidden explicitly after
+                        ' Modified is reset. The TextChanged raised by the clear ran while Modified
+                        ' was still True.
                         Me.TextBox1.Text = ""
                         Me.filetitle.Text = "無題"
                         TextBox1.Modified = False
                         Me.henkozumi.Visible = False
+                    Else
+                        Dim sdlg As New SaveFileDialog
+                        sdlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
+                        sdlg.CreatePrompt = False
+                        sdlg.OverwritePrompt = True
+                        sdlg.CheckPathExists = True
+                        sdlg.AddExtension = True
+                        ' Cancelling the save dialog leaves the text and Modified untouched, so the
+                        ' new-document request is abandoned.
+                        If sdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            Dim writer As IO.StreamWriter
+                            writer = New IO.StreamWriter(sdlg.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
+                            writer.Write(Me.TextBox1.Text)
+                            writer.Close()
+                            sdlg.Dispose()
+                            Me.filetitle.Text = sdlg.FileName
+                            Me.TextBox1.Text = ""
+                            Me.filetitle.Text = "無題"
+                            TextBox1.Modified = False
+                            Me.henkozumi.Visible = False
+                        End If
                     End If
+                ElseIf n = DialogResult.No Then
+                    Me.TextBox1.Text = ""
+                    Me.filetitle.Text = "無題"
+                    TextBox1.Modified = False
+                    Me.henkozumi.Visible = False
+                ElseIf n = DialogResult.Cancel Then
+
                 End If
-            ElseIf n = DialogResult.No Then
+            Else
                 Me.TextBox1.Text = ""
                 Me.filetitle.Text = "無題"
                 TextBox1.Modified = False
                 Me.henkozumi.Visible = False
-            ElseIf n = DialogResult.Cancel Then
 
             End If
-        Else
-            Me.TextBox1.Text = ""
-            Me.filetitle.Text = "無題"
-            TextBox1.Modified = False
-            Me.henkozumi.Visible = False
-
-        End If
+        Catch ex As Exception
+            ' A save that fails, such as to a read-only file, is reported, and the text stays.
+            MessageBox.Show("指定されたパスには保存できません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     '上書き保存ボタン押下時の処理
@@ -223,51 +228,61 @@ Partial Public Class main
     Private Sub 見出しToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 見出しToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_size
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     'イタリック体の挿入
     Private Sub イタリック体ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles イタリック体ToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_italic
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '等幅フォントの挿入
     Private Sub 等幅フォントToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 等幅フォントToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_tohaba
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '下線の挿入
     Private Sub 下線ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 下線ToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_kasen
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '取り消し文字の挿入
     Private Sub 取消線ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 取消線ToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_torikeshi
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '強調文字の挿入
     Private Sub 強調文字ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 強調文字ToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_emphasis
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '終了位置
     Private Sub 終了XToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了XToolStripMenuItem1.Click
+        ' True while the changes are saved, so that the catch can tell a failed save.
+        Dim saving As Boolean = False
         Try
             ' End stops the process immediately once the temp file is removed. On Cancel, or when
             ' the save dialog is declined, the method just returns and the editor stays open.
             If TextBox1.Modified = True Then
                 Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If n = DialogResult.Yes Then
+                    saving = True
                     If Me.filetitle.Text <> "無題" Then
                         Dim writer As IO.StreamWriter
                         writer = New IO.StreamWriter(Me.filetitle.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
                         writer.Write(Me.TextBox1.Text)
                         writer.Close()
+                        saving = False
                         'tempファイルを削除する
                         Dim mySubDir As String = Directory.GetCurrentDirectory
                         ' File.Delete does not throw when temp.html was never created. A missing
@@ -287,6 +302,7 @@ Partial Public Class main
                             writer = New IO.StreamWriter(sdlg.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
                             writer.Write(Me.TextBox1.Text)
                             writer.Close()
+                            saving = False
                             sdlg.Dispose()
                             'tempファイルを削除する
                             Dim mySubDir As String = Directory.GetCurrentDirectory
@@ -310,20 +326,24 @@ Partial Public Class main
                 End
             End If
         Catch ex As Exception
-            ' Any failure in this sequence, including a failed save, is reported and then the
-            ' program still ends.
+            ' Any failure in this sequence is reported. A failed save then keeps the editor open
+            ' with its text; after any other failure the program still ends.
             MessageBox.Show(ex.Message, "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If saving Then Exit Sub
             End
         End Try
     End Sub
 
     Private Sub main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' True while the changes are saved, so that the catch can tell a failed save.
+        Dim saving As Boolean = False
         Try
             ' Same decision tree as the exit menu, but a declined dialog must set e.Cancel, or the
             ' form would close anyway.
             If TextBox1.Modified = True Then
                 Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If n = DialogResult.Yes Then
+                    saving = True
                     ' Saving in place does not call End. The handler returns and the form finishes
                     ' its normal close.
                     If Me.filetitle.Text <> "無題" Then
@@ -331,6 +351,7 @@ Partial Public Class main
                         writer = New IO.StreamWriter(Me.filetitle.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
                         writer.Write(Me.TextBox1.Text)
                         writer.Close()
+                        saving = False
                         'tempファイルを削除する
                         Dim mySubDir As String = Directory.GetCurrentDirectory
                         File.Delete(mySubDir + "\temp\temp.html")
@@ -346,6 +367,7 @@ Partial Public Class main
                             writer = New IO.StreamWriter(sdlg.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
                             writer.Write(Me.TextBox1.Text)
                             writer.Close()
+                            saving = False
                             sdlg.Dispose()
                             'tempファイルを削除する
                             Dim mySubDir As String = Directory.GetCurrentDirectory
@@ -375,6 +397,11 @@ Partial Public Class main
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' A failed save cancels the close, so the unsaved text stays.
+            If saving Then
+                e.Cancel = True
+                Exit Sub
+            End If
             End
         End Try
     End Sub
@@ -394,18 +421,21 @@ Partial Public Class main
     Private Sub スクロールToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles スクロールToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_scroll
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '文字列点滅
     Private Sub 点滅ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 点滅ToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_tenmetsu
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '文字の色・大きさ指定
     Private Sub フォント指定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles フォント指定ToolStripMenuItem.Click
         Dim mo As New Sonyu_moji_font
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     '罫線の挿入
@@ -428,11 +458,13 @@ Partial Public Class main
     Private Sub URLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles URLToolStripMenuItem.Click
         Dim mo As New Sonyu_link
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     Private Sub メールToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles メールToolStripMenuItem.Click
         Dim mo As New Sonyu_mail_link
         mo.ShowDialog()
+        mo.Dispose()
     End Sub
 
     Private Sub TabPage1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
@@ -449,36 +481,76 @@ Partial Public Class main
     End Sub
 
     Private Sub 開くOToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くOToolStripButton.Click
-        If TextBox1.Modified = True Then
-            Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
-            ' For a document that already has a path, the text is saved in place before the open
-            ' dialog is offered.
-            If n = DialogResult.Yes Then
-                If Me.filetitle.Text <> "無題" Then
-                    Dim writer As IO.StreamWriter
-                    writer = New IO.StreamWriter(Me.filetitle.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
-                    writer.Write(Me.TextBox1.Text)
-                    writer.Close()
+        Try
+            If TextBox1.Modified = True Then
+                Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                ' For a document that already has a path, the text is saved in place before the open
+                ' dialog is offered.
+                If n = DialogResult.Yes Then
+                    If Me.filetitle.Text <> "無題" Then
+                        Dim writer As IO.StreamWriter
+                        writer = New IO.StreamWriter(Me.filetitle.Text, False, System.Text.Encoding.GetEncoding("shift_jis"))
+                        writer.Write(Me.TextBox1.Text)
+                        writer.Close()
+                        Dim odlg As New OpenFileDialog
+                        odlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
+                        odlg.CheckFileExists = True
+                        odlg.CheckPathExists = True
+                        odlg.AddExtension = True
+                        If odlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            ' The wait cursor covers the read of a large file. Default is restored
+                            ' once the text is in the editor.
+                            Me.Cursor = Cursors.WaitCursor
+                            Dim reader As IO.StreamReader
+                            Dim str As String
+                            ' This StreamReader constructor honours a byte order mark. A file starting
+                            ' with a UTF-8 BOM is read as UTF-8, and any file without one is read as
+                            ' Shift_JIS.
+                            reader = New IO.StreamReader(odlg.FileName, System.Text.Encoding.GetEncoding("shift_jis"))
+                            str = reader.ReadToEnd
+                            Me.filetitle.Text = odlg.FileName
+                            ' Modified is cleared before Text is assigned. The TextChanged raised by
+                            ' the assignment then reads False, and the changed marker stays hidden for
+                            ' a freshly loaded file.
+                            TextBox1.Modified = False
+                            Me.henkozumi.Visible = False
+                            Me.TextBox1.Text = str
+                            reader.Close()
+                            Me.Cursor = Cursors.Default
+                        End If
+                        odlg.Dispose()
+                    Else
+                        Dim sdlg As New SaveFileDialog
+                        sdlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
+                        sdlg.CreatePrompt = False
+                        sdlg.OverwritePrompt = True
+                        sdlg.CheckPathExists = True
+                        sdlg.AddExtension = True
+                        If sdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            Dim writer As IO.StreamWriter
+                            writer = New IO.StreamWriter(sdlg.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
+                            writer.Write(Me.TextBox1.Text)
+                            writer.Close()
+                            Me.filetitle.Text = sdlg.FileName
+                            TextBox1.Modified = False
+                            Me.henkozumi.Visible = False
+                            ' Saved, the page is unchanged now, so this shows the open dialog.
+                            開くOToolStripButton_Click(sender, e)
+                        End If
+                    End If
+                ElseIf n = DialogResult.No Then
                     Dim odlg As New OpenFileDialog
                     odlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
                     odlg.CheckFileExists = True
                     odlg.CheckPathExists = True
                     odlg.AddExtension = True
                     If odlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        ' The wait cursor covers the read of a large file. Default is restored
-                        ' once the text is in the editor.
                         Me.Cursor = Cursors.WaitCursor
                         Dim reader As IO.StreamReader
                         Dim str As String
-                        ' This StreamReader constructor honours a byte order mark. A file starting
-                        ' with a UTF-8 BOM is read as UTF-8, and any file without one is read as
-                        ' Shift_JIS.
                         reader = New IO.StreamReader(odlg.FileName, System.Text.Encoding.GetEncoding("shift_jis"))
                         str = reader.ReadToEnd
                         Me.filetitle.Text = odlg.FileName
-                        ' Modified is cleared before Text is assigned. The TextChanged raised by
-                        ' the assignment then reads False, and the changed marker stays hidden for
-                        ' a freshly loaded file.
                         TextBox1.Modified = False
                         Me.henkozumi.Visible = False
                         Me.TextBox1.Text = str
@@ -486,24 +558,11 @@ Partial Public Class main
                         Me.Cursor = Cursors.Default
                     End If
                     odlg.Dispose()
-                Else
-                    Dim sdlg As New SaveFileDialog
-                    sdlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
-                    sdlg.CreatePrompt = False
-                    sdlg.OverwritePrompt = True
-                    sdlg.CheckPathExists = True
-                    sdlg.AddExtension = True
-                    If sdlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-                        Dim writer As IO.StreamWriter
-                        writer = New IO.StreamWriter(sdlg.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
-                        writer.Write(Me.TextBox1.Text)
-                        writer.Close()
-                        Me.filetitle.Text = sdlg.FileName
-                        TextBox1.Modified = False
-                        Me.henkozumi.Visible = False
-                    End If
+                ElseIf n = DialogResult.Cancel Then
+                    ' Cancel keeps the current text and does not show the open dialog.
+                    Exit Sub
                 End If
-            ElseIf n = DialogResult.No Then
+            Else
                 Dim odlg As New OpenFileDialog
                 odlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
                 odlg.CheckFileExists = True
@@ -523,31 +582,12 @@ Partial Public Class main
                     Me.Cursor = Cursors.Default
                 End If
                 odlg.Dispose()
-            ElseIf n = DialogResult.Cancel Then
-                ' Cancel keeps the current text and does not show the open dialog.
-                Exit Sub
             End If
-        Else
-            Dim odlg As New OpenFileDialog
-            odlg.Filter = "HTMLファイル(*.html;*.htm)|*.html;*.htm"
-            odlg.CheckFileExists = True
-            odlg.CheckPathExists = True
-            odlg.AddExtension = True
-            If odlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Me.Cursor = Cursors.WaitCursor
-                Dim reader As IO.StreamReader
-                Dim str As String
-                reader = New IO.StreamReader(odlg.FileName, System.Text.Encoding.GetEncoding("shift_jis"))
-                str = reader.ReadToEnd
-                Me.filetitle.Text = odlg.FileName
-                TextBox1.Modified = False
-                Me.henkozumi.Visible = False
-                Me.TextBox1.Text = str
-                reader.Close()
-                Me.Cursor = Cursors.Default
-            End If
-            odlg.Dispose()
-        End If
+        Catch ex As Exception
+            ' A save or a read that fails is reported, and the wait cursor goes.
+            Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub 内容CToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内容CToolStripMenuItem1.Click

@@ -14,6 +14,13 @@ Partial Public Class main
         ' Wait cursor while the menu items are rebuilt, restored at the end.
         Cursor = Cursors.WaitCursor
 
+        ' Every item is hidden first, so a tool whose path was cleared does not stay listed.
+        tool1.Visible = False
+        tool2.Visible = False
+        tool3.Visible = False
+        tool4.Visible = False
+        tool5.Visible = False
+
         ' An unregistered tool has an empty path. In VB, a setting that is Nothing also compares
         ' equal to "", so it counts as unregistered as well.
         If My.Settings.ツール１パス <> "" Then
@@ -382,59 +389,63 @@ Partial Public Class main
     Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
         Dim form As New Sonyu_moji_size()
         form.ShowDialog()
-
+        form.Dispose()
     End Sub
 
 
     Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem39.Click
         Dim form As New Sonyu_moji_tohaba()
         form.ShowDialog()
-
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         Dim form As New Sonyu_moji_italic()
         form.ShowDialog()
-
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
         Dim form As New Sonyu_moji_kasen()
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem41.Click
         Dim form As New Sonyu_moji_torikeshi()
         form.ShowDialog()
-
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
         Dim form As New Sonyu_moji_emphasis()
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem43.Click
         Dim form As New Sonyu_moji_scroll()
         form.ShowDialog()
-
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem45.Click
         Dim form As New Sonyu_moji_font()
         form.ShowDialog()
-
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem44.Click
         Dim form As New Sonyu_moji_tenmetsu()
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
 
     Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem47.Click
         Dim form As New Sonyu_link()
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem51.Click
@@ -447,6 +458,7 @@ Partial Public Class main
     Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem48.Click
         Dim form As New Sonyu_mail_link()
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem50.Click

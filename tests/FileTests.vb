@@ -40,6 +40,21 @@ Public Class FileTests
                 Assert.Equal("<p>日本語のページ</p>", Main.TextBox1.Text)
                 Assert.Equal(page, Main.filetitle.Text)
                 Assert.False(Main.henkozumi.Visible)
+
+                ' Changes to an untitled page: Yes saves them through the save dialog, then opens.
+                For Each open As ToolStripItem In {Main.開くOToolStripMenuItem1, Main.開くOToolStripButton}
+                    Dim saved = Path.Combine(RunFolder, open.Name & ".html")
+                    Main.filetitle.Text = "無題"
+                    Main.TextBox1.Text = "<p>changed</p>"
+                    Main.TextBox1.Modified = True
+                    ExpectMessage(DialogResult.Yes)
+                    ExpectFile(saved)
+                    ExpectFile(page)
+                    open.PerformClick()
+                    Assert.Equal("<p>changed</p>", ReadFile(saved))
+                    Assert.Equal("<p>日本語のページ</p>", Main.TextBox1.Text)
+                    Assert.Equal(page, Main.filetitle.Text)
+                Next
             End Sub)
     End Sub
 
@@ -57,6 +72,26 @@ Public Class FileTests
                 Handler(Main, "TextBox1_DragDrop", Drop(txt))
                 Assert.Equal("ファイル形式が無効です。", heard)
                 Assert.Equal(htm, Main.filetitle.Text)
+
+                ' Unsaved changes: Cancel keeps them; Yes saves them, then the page is loaded.
+                Dim named = MakeFile("drop-named.html", "")
+                Main.filetitle.Text = named
+                Main.TextBox1.Text = "<p>changed</p>"
+                Main.TextBox1.Modified = True
+                ExpectMessage(DialogResult.Cancel)
+                Handler(Main, "TextBox1_DragDrop", Drop(htm))
+                Assert.Equal("<p>changed</p>", Main.TextBox1.Text)
+                ExpectMessage(DialogResult.Yes)
+                Handler(Main, "TextBox1_DragDrop", Drop(htm))
+                Assert.Equal("<p>changed</p>", ReadFile(named))
+                Assert.Equal("<p>落とした</p>", Main.TextBox1.Text)
+
+                ' A folder is reported, not thrown.
+                heard = Nothing
+                ExpectMessage(DialogResult.OK, Sub(text) heard = text)
+                Handler(Main, "TextBox1_DragDrop", Drop(RunFolder))
+                Assert.NotNull(heard)
+                Assert.Equal("<p>落とした</p>", Main.TextBox1.Text)
             End Sub)
     End Sub
 
@@ -157,7 +192,9 @@ Public Class FileTests
     Private Shared Sub Walk(wizard As html_tag_editor.new_file_wizard, template As String, target As String)
         wizard.go.PerformClick()
         Assert.Contains(Path.Combine(RunFolder, "template", "wizard.tem"), wizard.use_template_listbox.Items.Cast(Of String)())
-        wizard.use_template_listbox.SelectedItem = template
+        ' Without a template: one is chosen, then テンプレートを使わない is ticked.
+        wizard.use_template_listbox.SelectedItem = If(template, wizard.use_template_listbox.Items(0))
+        wizard.notemplate_checkbox.Checked = template Is Nothing
         wizard.go.PerformClick()
         wizard.title_inputbox.Text = "題名"
         wizard.go.PerformClick()
@@ -165,6 +202,10 @@ Public Class FileTests
         ExpectMessage(DialogResult.OK, Sub(text) heard = text)
         wizard.go.PerformClick()
         Assert.Equal("ファイルの保存先を直接入力するかディレクトリを参照して指定して下さい。", heard)
+        ExpectMessage(DialogResult.OK, Sub(text) heard = text)
+        wizard.savepas_inputbox.Text = Path.Combine(RunFolder, "no-folder", "page.html")
+        wizard.go.PerformClick()
+        Assert.Equal("指定されたパスには保存できません。", heard)
         wizard.savepas_inputbox.Text = target
         wizard.go.PerformClick()
     End Sub

@@ -43,6 +43,16 @@ Public Class StartTests
                                        ExpectMessage(DialogResult.Cancel)
                                        form.Close()
                                        Assert.True(form.Visible)
+                                       ' A save that fails keeps the program open, from the menu and from closing.
+                                       form.filetitle.Text = Path.Combine(RunFolder, "no-folder", "page.html")
+                                       ExpectMessage(DialogResult.Yes)
+                                       ExpectMessage(DialogResult.OK)
+                                       form.終了XToolStripMenuItem1.PerformClick()
+                                       ExpectMessage(DialogResult.Yes)
+                                       ExpectMessage(DialogResult.OK)
+                                       form.Close()
+                                       Assert.True(form.Visible)
+                                       form.filetitle.Text = saved
                                        ExpectMessage(DialogResult.Yes)
                                        form.Close()
                                    End Sub)
