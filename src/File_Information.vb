@@ -13,9 +13,9 @@ Public Class File_Information
                 Dim file_nm As String = Path.GetFileName(main.filetitle.Text)
                 Dim fl As FileInfo
                 fl = New FileInfo(main.filetitle.Text)
-                Dim file_puth As String = main.filetitle.Text
-                Dim creationTime As DateTime = File.GetCreationTime(file_puth)
-                Dim lastWriteTime As DateTime = File.GetLastWriteTime(file_puth)
+                Dim file_path As String = main.filetitle.Text
+                Dim creationTime As DateTime = File.GetCreationTime(file_path)
+                Dim lastWriteTime As DateTime = File.GetLastWriteTime(file_path)
                 ' Throws if the file is gone since saving; the Catch then reports it and closes
                 ' the dialog.
                 Dim file_si As Long = fl.Length

@@ -42,18 +42,18 @@ Partial Class RakuRakuHenkan
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.sukururu = New System.Windows.Forms.ComboBox()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
-        Me._8 = New System.Windows.Forms.CheckBox()
-        Me._7 = New System.Windows.Forms.CheckBox()
-        Me._6 = New System.Windows.Forms.CheckBox()
-        Me._5 = New System.Windows.Forms.CheckBox()
-        Me._4 = New System.Windows.Forms.CheckBox()
-        Me._3 = New System.Windows.Forms.CheckBox()
-        Me._2 = New System.Windows.Forms.CheckBox()
-        Me._1 = New System.Windows.Forms.CheckBox()
+        Me.minimizeButton_checkbox = New System.Windows.Forms.CheckBox()
+        Me.maximizeButton_checkbox = New System.Windows.Forms.CheckBox()
+        Me.singleInstance_checkbox = New System.Windows.Forms.CheckBox()
+        Me.showInTaskBar_checkbox = New System.Windows.Forms.CheckBox()
+        Me.navigable_checkbox = New System.Windows.Forms.CheckBox()
+        Me.innerBorder_checkbox = New System.Windows.Forms.CheckBox()
+        Me.contextMenu_checkbox = New System.Windows.Forms.CheckBox()
+        Me.caption_checkbox = New System.Windows.Forms.CheckBox()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
         Me.hyojijotai = New System.Windows.Forms.ComboBox()
         Me.Hint = New System.Windows.Forms.ToolTip(Me.components)
-        Me.Icon_pas_Dilaog = New System.Windows.Forms.OpenFileDialog()
+        Me.Icon_pas_Dialog = New System.Windows.Forms.OpenFileDialog()
         Me.HTA_save_Dialog = New System.Windows.Forms.SaveFileDialog()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -246,14 +246,14 @@ Partial Class RakuRakuHenkan
         '
         'GroupBox8
         '
-        Me.GroupBox8.Controls.Add(Me._8)
-        Me.GroupBox8.Controls.Add(Me._7)
-        Me.GroupBox8.Controls.Add(Me._6)
-        Me.GroupBox8.Controls.Add(Me._5)
-        Me.GroupBox8.Controls.Add(Me._4)
-        Me.GroupBox8.Controls.Add(Me._3)
-        Me.GroupBox8.Controls.Add(Me._2)
-        Me.GroupBox8.Controls.Add(Me._1)
+        Me.GroupBox8.Controls.Add(Me.minimizeButton_checkbox)
+        Me.GroupBox8.Controls.Add(Me.maximizeButton_checkbox)
+        Me.GroupBox8.Controls.Add(Me.singleInstance_checkbox)
+        Me.GroupBox8.Controls.Add(Me.showInTaskBar_checkbox)
+        Me.GroupBox8.Controls.Add(Me.navigable_checkbox)
+        Me.GroupBox8.Controls.Add(Me.innerBorder_checkbox)
+        Me.GroupBox8.Controls.Add(Me.contextMenu_checkbox)
+        Me.GroupBox8.Controls.Add(Me.caption_checkbox)
         Me.GroupBox8.Location = New System.Drawing.Point(12, 336)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(430, 107)
@@ -261,105 +261,105 @@ Partial Class RakuRakuHenkan
         Me.GroupBox8.TabStop = False
         Me.GroupBox8.Text = "変換設定"
         '
-        '_8
+        'minimizeButton_checkbox
         '
-        Me._8.AutoSize = True
-        Me._8.Checked = True
-        Me._8.CheckState = System.Windows.Forms.CheckState.Checked
-        Me._8.Location = New System.Drawing.Point(125, 84)
-        Me._8.Name = "_8"
-        Me._8.Size = New System.Drawing.Size(121, 16)
-        Me._8.TabIndex = 19
-        Me._8.Text = "最小化ボタンの表示"
-        Me.Hint.SetToolTip(Me._8, "タイトルバーの右側に表示される最小化ボタンを表示します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "片方が非表示の場合はクリックできなり非表示にはなり" & _
+        Me.minimizeButton_checkbox.AutoSize = True
+        Me.minimizeButton_checkbox.Checked = True
+        Me.minimizeButton_checkbox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.minimizeButton_checkbox.Location = New System.Drawing.Point(125, 84)
+        Me.minimizeButton_checkbox.Name = "minimizeButton_checkbox"
+        Me.minimizeButton_checkbox.Size = New System.Drawing.Size(121, 16)
+        Me.minimizeButton_checkbox.TabIndex = 19
+        Me.minimizeButton_checkbox.Text = "最小化ボタンの表示"
+        Me.Hint.SetToolTip(Me.minimizeButton_checkbox, "タイトルバーの右側に表示される最小化ボタンを表示します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "片方が非表示の場合はクリックできなり非表示にはなり" & _
         "ませんが「最大化ボタンの表示」も非表示にされると両方非表示になります。")
-        Me._8.UseVisualStyleBackColor = True
+        Me.minimizeButton_checkbox.UseVisualStyleBackColor = True
         '
-        '_7
+        'maximizeButton_checkbox
         '
-        Me._7.AutoSize = True
-        Me._7.Checked = True
-        Me._7.CheckState = System.Windows.Forms.CheckState.Checked
-        Me._7.Location = New System.Drawing.Point(6, 84)
-        Me._7.Name = "_7"
-        Me._7.Size = New System.Drawing.Size(121, 16)
-        Me._7.TabIndex = 18
-        Me._7.Text = "最大化ボタンの表示"
-        Me.Hint.SetToolTip(Me._7, "タイトルバーの右側に表示される最大化ボタンを表示します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "片方が非表示の場合はクリックできなり非表示にはなり" & _
+        Me.maximizeButton_checkbox.AutoSize = True
+        Me.maximizeButton_checkbox.Checked = True
+        Me.maximizeButton_checkbox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.maximizeButton_checkbox.Location = New System.Drawing.Point(6, 84)
+        Me.maximizeButton_checkbox.Name = "maximizeButton_checkbox"
+        Me.maximizeButton_checkbox.Size = New System.Drawing.Size(121, 16)
+        Me.maximizeButton_checkbox.TabIndex = 18
+        Me.maximizeButton_checkbox.Text = "最大化ボタンの表示"
+        Me.Hint.SetToolTip(Me.maximizeButton_checkbox, "タイトルバーの右側に表示される最大化ボタンを表示します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "片方が非表示の場合はクリックできなり非表示にはなり" & _
         "ませんが「最小化ボタンの表示」も非表示にされると両方非表示になります。")
-        Me._7.UseVisualStyleBackColor = True
+        Me.maximizeButton_checkbox.UseVisualStyleBackColor = True
         '
-        '_6
+        'singleInstance_checkbox
         '
-        Me._6.AutoSize = True
-        Me._6.Location = New System.Drawing.Point(160, 62)
-        Me._6.Name = "_6"
-        Me._6.Size = New System.Drawing.Size(106, 16)
-        Me._6.TabIndex = 17
-        Me._6.Text = "重複起動の禁止"
-        Me.Hint.SetToolTip(Me._6, "同じHTAの重複起動を禁止します。")
-        Me._6.UseVisualStyleBackColor = True
+        Me.singleInstance_checkbox.AutoSize = True
+        Me.singleInstance_checkbox.Location = New System.Drawing.Point(160, 62)
+        Me.singleInstance_checkbox.Name = "singleInstance_checkbox"
+        Me.singleInstance_checkbox.Size = New System.Drawing.Size(106, 16)
+        Me.singleInstance_checkbox.TabIndex = 17
+        Me.singleInstance_checkbox.Text = "重複起動の禁止"
+        Me.Hint.SetToolTip(Me.singleInstance_checkbox, "同じHTAの重複起動を禁止します。")
+        Me.singleInstance_checkbox.UseVisualStyleBackColor = True
         '
-        '_5
+        'showInTaskBar_checkbox
         '
-        Me._5.AutoSize = True
-        Me._5.Checked = True
-        Me._5.CheckState = System.Windows.Forms.CheckState.Checked
-        Me._5.Location = New System.Drawing.Point(6, 62)
-        Me._5.Name = "_5"
-        Me._5.Size = New System.Drawing.Size(148, 16)
-        Me._5.TabIndex = 16
-        Me._5.Text = "タスクバーへのアイコン表示"
-        Me.Hint.SetToolTip(Me._5, "タスクバーにアイコンを表示します。")
-        Me._5.UseVisualStyleBackColor = True
+        Me.showInTaskBar_checkbox.AutoSize = True
+        Me.showInTaskBar_checkbox.Checked = True
+        Me.showInTaskBar_checkbox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.showInTaskBar_checkbox.Location = New System.Drawing.Point(6, 62)
+        Me.showInTaskBar_checkbox.Name = "showInTaskBar_checkbox"
+        Me.showInTaskBar_checkbox.Size = New System.Drawing.Size(148, 16)
+        Me.showInTaskBar_checkbox.TabIndex = 16
+        Me.showInTaskBar_checkbox.Text = "タスクバーへのアイコン表示"
+        Me.Hint.SetToolTip(Me.showInTaskBar_checkbox, "タスクバーにアイコンを表示します。")
+        Me.showInTaskBar_checkbox.UseVisualStyleBackColor = True
         '
-        '_4
+        'navigable_checkbox
         '
-        Me._4.AutoSize = True
-        Me._4.Checked = True
-        Me._4.CheckState = System.Windows.Forms.CheckState.Checked
-        Me._4.Location = New System.Drawing.Point(125, 40)
-        Me._4.Name = "_4"
-        Me._4.Size = New System.Drawing.Size(255, 16)
-        Me._4.TabIndex = 15
-        Me._4.Text = "リンクがクリックされた時新しいウィンドウで表示する"
-        Me.Hint.SetToolTip(Me._4, "HTA上にあるリンクをクリックすると既定のブラウザで表示するか設定します。")
-        Me._4.UseVisualStyleBackColor = True
+        Me.navigable_checkbox.AutoSize = True
+        Me.navigable_checkbox.Checked = True
+        Me.navigable_checkbox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.navigable_checkbox.Location = New System.Drawing.Point(125, 40)
+        Me.navigable_checkbox.Name = "navigable_checkbox"
+        Me.navigable_checkbox.Size = New System.Drawing.Size(255, 16)
+        Me.navigable_checkbox.TabIndex = 15
+        Me.navigable_checkbox.Text = "リンクがクリックされた時新しいウィンドウで表示する"
+        Me.Hint.SetToolTip(Me.navigable_checkbox, "HTA上にあるリンクをクリックすると既定のブラウザで表示するか設定します。")
+        Me.navigable_checkbox.UseVisualStyleBackColor = True
         '
-        '_3
+        'innerBorder_checkbox
         '
-        Me._3.AutoSize = True
-        Me._3.Location = New System.Drawing.Point(6, 40)
-        Me._3.Name = "_3"
-        Me._3.Size = New System.Drawing.Size(111, 16)
-        Me._3.TabIndex = 14
-        Me._3.Text = "3Dボーダーの表示"
-        Me.Hint.SetToolTip(Me._3, "枠に縁を付けます。")
-        Me._3.UseVisualStyleBackColor = True
+        Me.innerBorder_checkbox.AutoSize = True
+        Me.innerBorder_checkbox.Location = New System.Drawing.Point(6, 40)
+        Me.innerBorder_checkbox.Name = "innerBorder_checkbox"
+        Me.innerBorder_checkbox.Size = New System.Drawing.Size(111, 16)
+        Me.innerBorder_checkbox.TabIndex = 14
+        Me.innerBorder_checkbox.Text = "3Dボーダーの表示"
+        Me.Hint.SetToolTip(Me.innerBorder_checkbox, "枠に縁を付けます。")
+        Me.innerBorder_checkbox.UseVisualStyleBackColor = True
         '
-        '_2
+        'contextMenu_checkbox
         '
-        Me._2.AutoSize = True
-        Me._2.Location = New System.Drawing.Point(125, 18)
-        Me._2.Name = "_2"
-        Me._2.Size = New System.Drawing.Size(135, 16)
-        Me._2.TabIndex = 13
-        Me._2.Text = "右クリックメニューの表示"
-        Me.Hint.SetToolTip(Me._2, "ブラウザで右クリックすると表示されるメニューを右クリックで表示できるようにします。。")
-        Me._2.UseVisualStyleBackColor = True
+        Me.contextMenu_checkbox.AutoSize = True
+        Me.contextMenu_checkbox.Location = New System.Drawing.Point(125, 18)
+        Me.contextMenu_checkbox.Name = "contextMenu_checkbox"
+        Me.contextMenu_checkbox.Size = New System.Drawing.Size(135, 16)
+        Me.contextMenu_checkbox.TabIndex = 13
+        Me.contextMenu_checkbox.Text = "右クリックメニューの表示"
+        Me.Hint.SetToolTip(Me.contextMenu_checkbox, "ブラウザで右クリックすると表示されるメニューを右クリックで表示できるようにします。。")
+        Me.contextMenu_checkbox.UseVisualStyleBackColor = True
         '
-        '_1
+        'caption_checkbox
         '
-        Me._1.AutoSize = True
-        Me._1.Checked = True
-        Me._1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me._1.Location = New System.Drawing.Point(6, 18)
-        Me._1.Name = "_1"
-        Me._1.Size = New System.Drawing.Size(113, 16)
-        Me._1.TabIndex = 12
-        Me._1.Text = "タイトルバーの表示"
-        Me.Hint.SetToolTip(Me._1, "タイトルバーを表示します。")
-        Me._1.UseVisualStyleBackColor = True
+        Me.caption_checkbox.AutoSize = True
+        Me.caption_checkbox.Checked = True
+        Me.caption_checkbox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.caption_checkbox.Location = New System.Drawing.Point(6, 18)
+        Me.caption_checkbox.Name = "caption_checkbox"
+        Me.caption_checkbox.Size = New System.Drawing.Size(113, 16)
+        Me.caption_checkbox.TabIndex = 12
+        Me.caption_checkbox.Text = "タイトルバーの表示"
+        Me.Hint.SetToolTip(Me.caption_checkbox, "タイトルバーを表示します。")
+        Me.caption_checkbox.UseVisualStyleBackColor = True
         '
         'GroupBox9
         '
@@ -382,10 +382,10 @@ Partial Class RakuRakuHenkan
         Me.hyojijotai.TabIndex = 0
         Me.Hint.SetToolTip(Me.hyojijotai, "ウィンドウが表示された時、最小化や最大化、普通に表示することができます。")
         '
-        'Icon_pas_Dilaog
+        'Icon_pas_Dialog
         '
-        Me.Icon_pas_Dilaog.Filter = "アイコン ファイル(*.ico)|*.ico"
-        Me.Icon_pas_Dilaog.Title = "アイコンの選択"
+        Me.Icon_pas_Dialog.Filter = "アイコン ファイル(*.ico)|*.ico"
+        Me.Icon_pas_Dialog.Title = "アイコンの選択"
         '
         'HTA_save_Dialog
         '
@@ -452,18 +452,18 @@ Partial Class RakuRakuHenkan
     Friend WithEvents MaskedTextBox1 As System.Windows.Forms.MaskedTextBox
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
-    Friend WithEvents _4 As System.Windows.Forms.CheckBox
-    Friend WithEvents _3 As System.Windows.Forms.CheckBox
-    Friend WithEvents _2 As System.Windows.Forms.CheckBox
-    Friend WithEvents _1 As System.Windows.Forms.CheckBox
+    Friend WithEvents navigable_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents innerBorder_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents contextMenu_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents caption_checkbox As System.Windows.Forms.CheckBox
     Friend WithEvents sukururu As System.Windows.Forms.ComboBox
-    Friend WithEvents _5 As System.Windows.Forms.CheckBox
-    Friend WithEvents _8 As System.Windows.Forms.CheckBox
-    Friend WithEvents _7 As System.Windows.Forms.CheckBox
-    Friend WithEvents _6 As System.Windows.Forms.CheckBox
+    Friend WithEvents showInTaskBar_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents minimizeButton_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents maximizeButton_checkbox As System.Windows.Forms.CheckBox
+    Friend WithEvents singleInstance_checkbox As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents Hint As System.Windows.Forms.ToolTip
-    Friend WithEvents Icon_pas_Dilaog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Icon_pas_Dialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents HTA_save_Dialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents hyojijotai As System.Windows.Forms.ComboBox
 End Class

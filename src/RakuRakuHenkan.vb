@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text
 Public Class RakuRakuHenkan
 
-    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load '起動時に選択項目を初期化
+    Private Sub RakuRakuHenkan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load '起動時に選択項目を初期化
         ' Index 0 ensures no combo sends empty text into the header.
         sutairu.SelectedIndex = 0
         kyokaisen.SelectedIndex = 0
@@ -34,19 +34,19 @@ Public Class RakuRakuHenkan
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Icon_pas_Dilaog.ShowDialog()
+        Icon_pas_Dialog.ShowDialog()
 
     End Sub
-    Private Sub Icon_pas_Dilaog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Icon_pas_Dilaog.FileOk
+    Private Sub Icon_pas_Dialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Icon_pas_Dialog.FileOk
 
 
-        If Path.GetExtension(Icon_pas_Dilaog.FileName).ToLower <> ".ico" Then 'アイコンファイルでなければ警告
+        If Path.GetExtension(Icon_pas_Dialog.FileName).ToLower <> ".ico" Then 'アイコンファイルでなければ警告
             MessageBox.Show("アイコン以外のファイルは指定できません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Cancelling inside FileOk keeps the dialog open so another file can be picked.
             e.Cancel = True
         Else
 
-            icon_pas.Text = Icon_pas_Dilaog.FileName
+            icon_pas.Text = Icon_pas_Dialog.FileName
         End If
 
     End Sub
@@ -83,17 +83,17 @@ Public Class RakuRakuHenkan
             ' must stay the same.
             Dim sr As New StreamReader(pas.Text, System.Text.Encoding.GetEncoding("shift_jis"))
 
-            Dim Text As String = sr.ReadToEnd
+            Dim page As String = sr.ReadToEnd
             sr.Close()
 
-            Dim newText As String
-            Dim newText2 As String
+            Dim yesHeader As String
+            Dim hta As String
             Dim newText3 As String
-            Dim newText4 As String
+            Dim header As String
 
             ' The header goes at offset 0 (inserted below), before any of the page's own markup.
             ' Each Boolean is joined as the text "True" or "False".
-            newText4 = ("<hta:application" & vbCrLf & _
+            header = ("<hta:application" & vbCrLf & _
                                    "applicationname=""" & namae.Text & """" & vbCrLf & _
                                    "icon=""" & icon_pas.Text & """" & vbCrLf & _
                                    "version=""" & MaskedTextBox1.Text & """" & vbCrLf & _
@@ -101,23 +101,23 @@ Public Class RakuRakuHenkan
                                    "borderStyle=""" & kyokaisen.Text & """" & vbCrLf & _
                                    "windowState=""" & hyojijotai.Text & """" & vbCrLf & _
                                    "scroll=""" & sukururu.Text & """" & vbCrLf & _
-                                   "caption=""" & _1.Checked & """" & vbCrLf & _
-                                   "contextMenu=""" & _2.Checked & """" & vbCrLf & _
-                                   "innerBorder=""" & _3.Checked & """" & vbCrLf & _
-                                   "navigable=""" & _4.Checked & """" & vbCrLf & _
-                                   "showInTaskBar=""" & _5.Checked & """" & vbCrLf & _
-                                   "singleInstance=""" & _6.Checked & """" & vbCrLf & _
-                                   "maximizeButton=""" & _7.Checked & """" & vbCrLf & _
-                                   "minimizeButton=""" & _8.Checked & """" & vbCrLf & _
+                                   "caption=""" & caption_checkbox.Checked & """" & vbCrLf & _
+                                   "contextMenu=""" & contextMenu_checkbox.Checked & """" & vbCrLf & _
+                                   "innerBorder=""" & innerBorder_checkbox.Checked & """" & vbCrLf & _
+                                   "navigable=""" & navigable_checkbox.Checked & """" & vbCrLf & _
+                                   "showInTaskBar=""" & showInTaskBar_checkbox.Checked & """" & vbCrLf & _
+                                   "singleInstance=""" & singleInstance_checkbox.Checked & """" & vbCrLf & _
+                                   "maximizeButton=""" & maximizeButton_checkbox.Checked & """" & vbCrLf & _
+                                   "minimizeButton=""" & minimizeButton_checkbox.Checked & """" & vbCrLf & _
                                    "/>")
             ' At most 8 of each are replaced, in the header alone, so the page body keeps its own
             ' text. A name or icon path containing "True" or "False" uses up one of the eight.
-            newText = Replace(newText4, "True", "yes", 1, 8)
-            newText2 = Text.Insert(0, Replace(newText, "False", "no", 1, 8))
+            yesHeader = Replace(header, "True", "yes", 1, 8)
+            hta = page.Insert(0, Replace(yesHeader, "False", "no", 1, 8))
 
-            Dim SR2 As New StreamWriter(HTA_save_Dialog.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
-            SR2.Write(newText2)
-            SR2.Close()
+            Dim sw As New StreamWriter(HTA_save_Dialog.FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
+            sw.Write(hta)
+            sw.Close()
 
             MessageBox.Show(HTA_save_Dialog.FileName & "の変換に成功しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()

@@ -40,7 +40,7 @@ Handles Button3.Click
     ''' <summary>
     ''' Endless play ignores the count, so the count box is disabled.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mugen.CheckedChanged
+    Private Sub mugen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mugen.CheckedChanged
         If mugen.Checked Then
             Me.roop.Enabled = False
         Else

@@ -21,17 +21,17 @@ Public Class Sonyu_Object_form
     'OKボタンを押した時の動作
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim kekka As String
-        Dim keishiki As String
+        Dim method As String
 
         ' Index 0 is the URI item, so get; every other index, including -1, gives post.
         If Me.keishiki.SelectedIndex = 0 Then
-            keishiki = "get"
+            method = "get"
         Else
-            keishiki = "post"
+            method = "post"
         End If
 
         ' Two line breaks leave an empty line between the tags for the form content.
-        kekka = "<form method=""" & keishiki & """ action=""" & Me.soushinsaki.Text & """>" & vbNewLine & vbNewLine & "</form>"
+        kekka = "<form method=""" & method & """ action=""" & Me.soushinsaki.Text & """>" & vbNewLine & vbNewLine & "</form>"
 
         main.TextBox1.SelectedText = kekka.ToString
         main.TextBox1.Modified = True

@@ -14,7 +14,7 @@ Public Class Sonyu_moji_font
         Me.Close()
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shiyofont.SelectedIndexChanged
+    Private Sub shiyofont_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shiyofont.SelectedIndexChanged
         ' Selecting only copies the name into TextBox1, where it can still be edited.
         TextBox1.Text = shiyofont.Text
     End Sub

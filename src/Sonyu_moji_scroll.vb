@@ -1,7 +1,7 @@
 Public Class Sonyu_moji_scroll
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim hyouji As String
-        Dim hou As String
+        Dim houkou As String
         Dim ugokikata As String
         ' ugokikata1 and houkou1 start checked, and each set shares one group box, so one branch
         ' below always assigns.
@@ -13,18 +13,18 @@ Public Class Sonyu_moji_scroll
             ugokikata = "alternate"
         End If
         If Me.houkou1.Checked = True Then
-            hou = "left"
+            houkou = "left"
         ElseIf Me.houkou2.Checked = True Then
-            hou = "right"
+            houkou = "right"
         ElseIf Me.houkou3.Checked = True Then
-            hou = "up"
+            houkou = "up"
         ElseIf Me.houkou4.Checked = True Then
-            hou = "down"
+            houkou = "down"
         End If
         ' Chr(34) supplies the quotes; the defaults give behavior="scroll" direction="left"
         ' loop="0".
         hyouji = "<marquee behavior=" & Chr(34) & ugokikata & Chr(34) & _
-        " direction=" & Chr(34) & hou & Chr(34) & " loop=" & Chr(34) & _
+        " direction=" & Chr(34) & houkou & Chr(34) & " loop=" & Chr(34) & _
         Me.kaisu.Value & Chr(34) & ">" & Me.hyoji.Text & "</marquee>"
         main.TextBox1.SelectedText = hyouji.ToString
         main.TextBox1.Modified = True
@@ -36,7 +36,7 @@ Public Class Sonyu_moji_scroll
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mugen.CheckedChanged
+    Private Sub mugen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mugen.CheckedChanged
         Me.kaisu.Enabled = Not Me.mugen.Checked
         ' Every toggle resets kaisu to 0, so unchecking mugen also starts the count at 0.
         Me.kaisu.Value = 0

@@ -102,7 +102,7 @@ Partial Class main
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents スクリプトToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents メッセージダイアログの表示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 文字の表示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents メッセージダイアログの表示ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 変数の宣言ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 条件式ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

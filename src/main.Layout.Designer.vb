@@ -77,7 +77,7 @@ Partial Class main
         Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
         Me.スクリプトToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripSeparator()
-        Me.メッセージダイアログの表示ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.文字の表示ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.メッセージダイアログの表示ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.入力ボックスの表示ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.変数の宣言ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -647,7 +647,7 @@ Partial Class main
         '
         'ToolStripMenuItem10
         '
-        Me.ToolStripMenuItem10.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.スクリプトToolStripMenuItem, Me.ToolStripMenuItem12, Me.メッセージダイアログの表示ToolStripMenuItem, Me.メッセージダイアログの表示ToolStripMenuItem1, Me.入力ボックスの表示ToolStripMenuItem, Me.変数の宣言ToolStripMenuItem, Me.条件式ToolStripMenuItem, Me.ToolStripMenuItem15, Me.コメントToolStripMenuItem})
+        Me.ToolStripMenuItem10.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.スクリプトToolStripMenuItem, Me.ToolStripMenuItem12, Me.文字の表示ToolStripMenuItem, Me.メッセージダイアログの表示ToolStripMenuItem1, Me.入力ボックスの表示ToolStripMenuItem, Me.変数の宣言ToolStripMenuItem, Me.条件式ToolStripMenuItem, Me.ToolStripMenuItem15, Me.コメントToolStripMenuItem})
         Me.ToolStripMenuItem10.Name = "ToolStripMenuItem10"
         Me.ToolStripMenuItem10.Size = New System.Drawing.Size(160, 22)
         Me.ToolStripMenuItem10.Text = "Java Script"
@@ -663,11 +663,11 @@ Partial Class main
         Me.ToolStripMenuItem12.Name = "ToolStripMenuItem12"
         Me.ToolStripMenuItem12.Size = New System.Drawing.Size(229, 6)
         '
-        'メッセージダイアログの表示ToolStripMenuItem
+        '文字の表示ToolStripMenuItem
         '
-        Me.メッセージダイアログの表示ToolStripMenuItem.Name = "メッセージダイアログの表示ToolStripMenuItem"
-        Me.メッセージダイアログの表示ToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
-        Me.メッセージダイアログの表示ToolStripMenuItem.Text = "文字の表示"
+        Me.文字の表示ToolStripMenuItem.Name = "文字の表示ToolStripMenuItem"
+        Me.文字の表示ToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
+        Me.文字の表示ToolStripMenuItem.Text = "文字の表示"
         '
         'メッセージダイアログの表示ToolStripMenuItem1
         '

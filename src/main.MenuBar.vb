@@ -590,7 +590,7 @@ Partial Public Class main
         End Try
     End Sub
 
-    Private Sub 内容CToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内容CToolStripMenuItem1.Click
+    Private Sub 内容CToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内容CToolStripMenuItem1.Click
         Help.ShowHelp(Me, "help.chm")
     End Sub
 
@@ -644,7 +644,7 @@ Partial Public Class main
         mo.Dispose()
     End Sub
 
-    Private Sub 泥用ボタンToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ボタンToolStripMenuItem.Click
+    Private Sub ボタンToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ボタンToolStripMenuItem.Click
         Dim mo As New Sonyu_object_button
         mo.ShowDialog()
         mo.Dispose()
@@ -743,7 +743,7 @@ Partial Public Class main
         Me.Preview.Refresh()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles goback.Click
+    Private Sub goback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles goback.Click
         Me.Preview.GoBack()
     End Sub
 
@@ -810,7 +810,7 @@ Partial Public Class main
         Me.henkozumi.Visible = True
     End Sub
 
-    Private Sub 文字の表示ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles メッセージダイアログの表示ToolStripMenuItem.Click
+    Private Sub 文字の表示ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 文字の表示ToolStripMenuItem.Click
         Dim mo As New Sonyu_Script_Mojiretsu
         mo.ShowDialog()
         mo.Dispose()

@@ -664,7 +664,7 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub ブラウザーの痕跡削除ToolStripMenuItem_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ブラウザーの痕跡削除ToolStripMenuItem.Click
+    Private Sub ブラウザーの痕跡削除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ブラウザーの痕跡削除ToolStripMenuItem.Click
         ' When checked, the tool runs as its own program, looked up by file name from the current
         ' directory. Otherwise the built-in dialog opens modally.
         If 外部アプリケーションとして起動するToolStripMenuItem.CheckState = Windows.Forms.CheckState.Checked Then

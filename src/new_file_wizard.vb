@@ -14,7 +14,7 @@ Public Class new_file_wizard
     ''' The current step is whichever panel is Enabled, and exactly one step panel is enabled at a
     ''' time. Each branch hands that role to the next panel.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles go.Click
+    Private Sub go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles go.Click
         If step1.Enabled = True Then
             step1.Enabled = False
             step1.Visible = False
@@ -35,8 +35,8 @@ Public Class new_file_wizard
 
                 use_template_listbox.Items.AddRange(files)
             Catch ex As Exception
-                Dim cut5 As String = IO.Directory.GetCurrentDirectory
-                MessageBox.Show("" & cut5 & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
+                Dim currentDirectory As String = IO.Directory.GetCurrentDirectory
+                MessageBox.Show("" & currentDirectory & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
                  "このページを飛ばします。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' If the template folder can't be listed, this jumps into the step-2 branch, going
                 ' straight on to the title step.
@@ -57,7 +57,6 @@ pagetobi:
             step4.Location = New Point(12, 12)
 
             Dim kijisaki As String
-            Dim title As String
             Dim use_template As String
             ' With nothing selected, SelectedItem is Nothing, which VB compares equal to "", so no
             ' selection means no template.
@@ -75,15 +74,13 @@ pagetobi:
                 st.Close()
             End If
 
-            ' Here title holds the template text. The page title itself comes from title_inputbox.
-            title = kijisaki
             Dim use_a_template As String
             use_a_template = use_template_listbox.SelectedItem
             If use_a_template = "" Then
                 file_textbox.Text = "<html>" + vbNewLine + "<head>" + vbNewLine + "<title>" + title_inputbox.Text + "</title>" + vbNewLine + "</head>" + vbNewLine + "<body>" + vbNewLine + vbNewLine + vbNewLine + vbNewLine + "</body>" + vbNewLine + "</html>"
 
             Else
-                file_textbox.Text = "<html>" + vbNewLine + "<head>" + vbNewLine + "<title>" + title_inputbox.Text + "</title>" + vbNewLine + "</head>" + vbNewLine + "<body>" + vbNewLine + vbNewLine + title + vbNewLine + vbNewLine + "</body>" + vbNewLine + "</html>"
+                file_textbox.Text = "<html>" + vbNewLine + "<head>" + vbNewLine + "<title>" + title_inputbox.Text + "</title>" + vbNewLine + "</head>" + vbNewLine + "<body>" + vbNewLine + vbNewLine + kijisaki + vbNewLine + vbNewLine + "</body>" + vbNewLine + "</html>"
 
             End If
             ' The button now finishes the wizard. back_Click restores the caption.
@@ -157,8 +154,8 @@ pagetobi:
 
                 use_template_listbox.Items.AddRange(files)
             Catch ex As Exception
-                Dim cut5 As String = IO.Directory.GetCurrentDirectory
-                MessageBox.Show("" & cut5 & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
+                Dim currentDirectory As String = IO.Directory.GetCurrentDirectory
+                MessageBox.Show("" & currentDirectory & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
                  "このページを飛ばします。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' On failure, going back skips step 2 and lands on step 1.
                 GoTo tobi3

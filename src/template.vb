@@ -23,15 +23,15 @@ Public Class template
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            Dim Text As String
+            Dim templateText As String
             ' Reads as Shift-JIS, the same encoding template_save writes with. With nothing
             ' selected SelectedItem is Nothing, the catch passes over the error and the dialog
             ' stays open; a selected template that can't be read is reported.
             Dim Reader As New System.IO.StreamReader(ListBox1.SelectedItem.ToString, System.Text.Encoding.GetEncoding("shift_jis"))
-            Text = Reader.ReadToEnd
+            templateText = Reader.ReadToEnd
             My.Forms.main.TextBox1.Modified = True
             My.Forms.main.henkozumi.Visible = True
-            My.Forms.main.TextBox1.Text = Text
+            My.Forms.main.TextBox1.Text = templateText
             Reader.Close()
             Me.Close()
         Catch ex As Exception
@@ -73,12 +73,12 @@ Public Class template
 
     Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         Try
-            Dim Text As String
+            Dim templateText As String
             Dim Reader As New System.IO.StreamReader(ListBox1.SelectedItem.ToString, System.Text.Encoding.GetEncoding("shift_jis"))
-            Text = Reader.ReadToEnd
+            templateText = Reader.ReadToEnd
             My.Forms.main.TextBox1.Modified = True
             My.Forms.main.henkozumi.Visible = True
-            My.Forms.main.TextBox1.Text = Text
+            My.Forms.main.TextBox1.Text = templateText
             Reader.Close()
             Me.Close()
         Catch ex As Exception

@@ -219,7 +219,7 @@ Public Class InsertTests
         Run(Sub()
                 Main.スクリプトToolStripMenuItem.PerformClick()
                 Assert.Equal("<script>" & vbCrLf & vbCrLf & "</script>", Main.TextBox1.Text)
-                Assert.Equal("document.write(""こんにちは"");", Insert(Main.メッセージダイアログの表示ToolStripMenuItem,
+                Assert.Equal("document.write(""こんにちは"");", Insert(Main.文字の表示ToolStripMenuItem,
                     Typed(Of Sonyu_Script_Mojiretsu)(Function(f) f.TextBox1, "こんにちは", Function(f) f.Button1)))
                 Assert.Equal("alert(""注意"");", Insert(Main.メッセージダイアログの表示ToolStripMenuItem1,
                     Typed(Of Sonyu_Script_Messagedialog)(Function(f) f.TextBox1, "注意", Function(f) f.Button1)))
