@@ -51,7 +51,7 @@ Public Class Computer_Information
         'ユーザー名
         Dim myuser As String
         myuser = My.User.Name
-        info_2.Text = "現在ログインしているユーザー： " & myuser & ""
+        info_2.Text = "現在ログインしているユーザー： " & myuser
         'マウスカーソルをデフォルトに戻す
         Me.Cursor = Cursors.Default
     End Sub
@@ -91,11 +91,11 @@ Public Class Computer_Information
         "使用しているWindowsの名前： " & OSName & _
         ControlChars.NewLine & "使用しているWindowsのバージョン： " & OSVersion & _
         ControlChars.NewLine & "空き物理メモリサイズ/合計物理メモリサイズ： " & mem & "/" & mem_all & ControlChars.NewLine & _
-        "空き仮想メモリサイズ/合計仮想メモリサイズ： " & vmem & "/" & vmem_all & ""
+        "空き仮想メモリサイズ/合計仮想メモリサイズ： " & vmem & "/" & vmem_all
         'ユーザー名
         Dim myuser As String
         myuser = My.User.Name
-        info_2.Text = "現在ログインしているユーザー： " & myuser & ""
+        info_2.Text = "現在ログインしているユーザー： " & myuser
         'マウスカーソルをデフォルトに戻す
         Me.Cursor = Cursors.Default
     End Sub

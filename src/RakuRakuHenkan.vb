@@ -88,12 +88,11 @@ Public Class RakuRakuHenkan
 
             Dim yesHeader As String
             Dim hta As String
-            Dim newText3 As String
             Dim header As String
 
             ' The header goes at offset 0 (inserted below), before any of the page's own markup.
             ' Each Boolean is joined as the text "True" or "False".
-            header = ("<hta:application" & vbCrLf & _
+            header = "<hta:application" & vbCrLf & _
                                    "applicationname=""" & namae.Text & """" & vbCrLf & _
                                    "icon=""" & icon_pas.Text & """" & vbCrLf & _
                                    "version=""" & MaskedTextBox1.Text & """" & vbCrLf & _
@@ -109,7 +108,7 @@ Public Class RakuRakuHenkan
                                    "singleInstance=""" & singleInstance_checkbox.Checked & """" & vbCrLf & _
                                    "maximizeButton=""" & maximizeButton_checkbox.Checked & """" & vbCrLf & _
                                    "minimizeButton=""" & minimizeButton_checkbox.Checked & """" & vbCrLf & _
-                                   "/>")
+                                   "/>"
             ' At most 8 of each are replaced, in the header alone, so the page body keeps its own
             ' text. A name or icon path containing "True" or "False" uses up one of the eight.
             yesHeader = Replace(header, "True", "yes", 1, 8)

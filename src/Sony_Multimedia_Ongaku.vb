@@ -51,11 +51,9 @@ Handles Button3.Click
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Not mugen.Checked Then
             ' roop stays between 1 and 30, so a count of 3 gives loop="3".
-            Dim yomitori As String = "<bgsound src=""" & link.Text & """ loop=""" & roop.Value & """>"
-            main.TextBox1.SelectedText = yomitori.ToString
+            main.TextBox1.SelectedText = "<bgsound src=""" & link.Text & """ loop=""" & roop.Value & """>"
         Else
-            Dim yomitori2 As String = "<bgsound src=""" & link.Text & """ loop=""infinite"">"
-            main.TextBox1.SelectedText = yomitori2.ToString
+            main.TextBox1.SelectedText = "<bgsound src=""" & link.Text & """ loop=""infinite"">"
         End If
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
@@ -66,8 +64,7 @@ Handles Button3.Click
         Me.Cursor = Cursors.WaitCursor
         If Repro = 0 Then
 
-            Dim MediaFileName As String = link.Text
-            Dim com As String = "open """ & MediaFileName & """ alias " & aliasName
+            Dim com As String = "open """ & link.Text & """ alias " & aliasName
             ' A nonzero result means open failed; Repro stays 0 and the button text is unchanged.
             If mciSendString(com, Nothing, 0, IntPtr.Zero) Then
                 Me.Cursor = Cursors.Default

@@ -4,8 +4,7 @@ Public Class Sonyu_Comment
     ''' Button1 also carries DialogResult.Cancel, so callers see Cancel even after inserting.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim sonyu_code As String = "<!-- " & TextBox1.Text & " -->"
-        main.TextBox1.SelectedText = sonyu_code.ToString
+        main.TextBox1.SelectedText = "<!-- " & TextBox1.Text & " -->"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

@@ -30,12 +30,10 @@ Public Class Sonyu_Layout_SauceChord
         ofd.AddExtension = True
         'ダイアログボックスを表示し、戻り値が[OK]の場合
         If ofd.ShowDialog() = DialogResult.OK Then
-            Dim FILETEXT As String
             'ここシフトJISなんだ(SJISファイルじゃなくてもUTF-8だったら文字化けする)
             Dim file As New System.IO.StreamReader(ofd.FileName, System.Text.Encoding.GetEncoding("shift_jis"))
-            FILETEXT = file.ReadToEnd()
             ' This replaces everything in the box rather than appending.
-            TextBox1.Text = FILETEXT
+            TextBox1.Text = file.ReadToEnd()
             file.Close()
         End If
         ' This runs whether or not a file was chosen.
@@ -46,13 +44,11 @@ Public Class Sonyu_Layout_SauceChord
         'ここでHTML形式に合わせたコードに変換して
         '<PRE>
         '<CODE>
-        Dim a As String
         ' Each tag gets its own line, so x=1 becomes five lines: <pre>, <code>, x=1, </code>,
         ' </pre>. Empty text still leaves a blank line between the tags. &, < and > in the code
         ' are written as entities, so the browser shows them instead of reading them as markup.
-        a = "<pre>" + vbCrLf + "<code>" + vbCrLf + TextBox1.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") + vbCrLf + "</code>" + vbCrLf + "</pre>"
         '挿入
-        main.TextBox1.SelectedText = a.ToString
+        main.TextBox1.SelectedText = "<pre>" + vbCrLf + "<code>" + vbCrLf + TextBox1.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") + vbCrLf + "</code>" + vbCrLf + "</pre>"
         '変更済みフラグ管理
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

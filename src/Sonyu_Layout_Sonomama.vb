@@ -6,9 +6,8 @@ Public Class Sonyu_Layout_Sonomama
 
         ' The CRLFs put the pre tags on their own lines; empty text still gives an empty pre
         ' block. &, < and > are written as entities, so the text shows as it is typed.
-        Dim MAsage As String = "<pre>" + vbCrLf + TextBox1.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") + vbCrLf _
+        main.TextBox1.SelectedText = "<pre>" + vbCrLf + TextBox1.Text.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;") + vbCrLf _
                 + "</pre>"
-        main.TextBox1.SelectedText = MAsage.ToString
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
 
@@ -38,10 +37,7 @@ Public Class Sonyu_Layout_Sonomama
             Dim sr As New StreamReader(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding("shift_jis"))
 
 
-            Dim all As String = sr.ReadToEnd()
-
-
-            TextBox1.Text = all
+            TextBox1.Text = sr.ReadToEnd()
 
             sr.Close()
 

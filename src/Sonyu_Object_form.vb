@@ -20,7 +20,6 @@ Public Class Sonyu_Object_form
 
     'OKボタンを押した時の動作
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim kekka As String
         Dim method As String
 
         ' Index 0 is the URI item, so get; every other index, including -1, gives post.
@@ -31,9 +30,7 @@ Public Class Sonyu_Object_form
         End If
 
         ' Two line breaks leave an empty line between the tags for the form content.
-        kekka = "<form method=""" & method & """ action=""" & Me.soushinsaki.Text & """>" & vbNewLine & vbNewLine & "</form>"
-
-        main.TextBox1.SelectedText = kekka.ToString
+        main.TextBox1.SelectedText = "<form method=""" & method & """ action=""" & Me.soushinsaki.Text & """>" & vbNewLine & vbNewLine & "</form>"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Close()

@@ -19,7 +19,7 @@ Public Class Sonyu_Script_Dim
             code = "var " & namae.Text & " = """ & dainyu_moji.Text & """;"
         End If
         ' Replaces the editor's selection, or inserts at the cursor if none.
-        main.TextBox1.SelectedText = code.ToString
+        main.TextBox1.SelectedText = code
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
 

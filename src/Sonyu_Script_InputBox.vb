@@ -1,9 +1,7 @@
 Public Class Sonyu_Script_InputBox
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim target As String = "prompt(""" & message.Text & """, """ & shokichi.Text & """);"
-
-        main.TextBox1.SelectedText = target.ToString()
+        main.TextBox1.SelectedText = "prompt(""" & message.Text & """, """ & shokichi.Text & """);"
 
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

@@ -1,9 +1,7 @@
 Public Class Sonyu_Script_Messagedialog
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim target As String = "alert(""" & TextBox1.Text & """);"
-
-        main.TextBox1.SelectedText = target.ToString()
+        main.TextBox1.SelectedText = "alert(""" & TextBox1.Text & """);"
 
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

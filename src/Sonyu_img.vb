@@ -27,11 +27,9 @@ Public Class Sonyu_img
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '構成要素に分割してみる
         'link+hyoji
-        Dim a As String
         ' Both values go in as typed, so a.png and cat give <img src="a.png" alt="cat">.
-        a = "<img src=" + Chr(34) + link.Text + Chr(34) + " alt=" + Chr(34) + hyoji.Text + Chr(34) + ">"
         '挿入処理
-        main.TextBox1.SelectedText = a.ToString
+        main.TextBox1.SelectedText = "<img src=" + Chr(34) + link.Text + Chr(34) + " alt=" + Chr(34) + hyoji.Text + Chr(34) + ">"
         '変更ありマーク処理
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

@@ -19,12 +19,9 @@ Public Class Sonyu_link
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim MAsage As String
         ' For example, link a.html and text Top give <a href="a.html">Top</a>; empty text gives a
         ' link with nothing to click.
-        MAsage = "<a href=" + Chr(34) + link.Text + Chr(34) + ">" + hyoji.Text + "</a>"
-
-        main.TextBox1.SelectedText = MAsage.ToString
+        main.TextBox1.SelectedText = "<a href=" + Chr(34) + link.Text + Chr(34) + ">" + hyoji.Text + "</a>"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

@@ -4,13 +4,9 @@ Public Class Sonyu_moji_emphasis
 
         ' Index 0 (普通) gives em. Any other index, i.e. 強い, gives strong.
         If lv.SelectedIndex = 0 Then
-            Dim emptext As String = "<em>" + hyoji.Text + "</em>"
-
-            main.TextBox1.SelectedText = emptext.ToString
+            main.TextBox1.SelectedText = "<em>" + hyoji.Text + "</em>"
         Else
-            Dim emptext As String = "<strong>" + hyoji.Text + "</strong>"
-
-            main.TextBox1.SelectedText = emptext.ToString
+            main.TextBox1.SelectedText = "<strong>" + hyoji.Text + "</strong>"
         End If
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

@@ -4,9 +4,7 @@ Public Class Sonyu_moji_font
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' The face is read from TextBox1, so a typed name also works. An empty box gives face="".
-        Dim fonttext As String = String.Format("<font face=""{0}"">{1}</font>", TextBox1.Text, hyoji.Text)
-
-        main.TextBox1.SelectedText = fonttext.ToString
+        main.TextBox1.SelectedText = String.Format("<font face=""{0}"">{1}</font>", TextBox1.Text, hyoji.Text)
         main.TextBox1.Modified = True
 
         main.henkozumi.Visible = True
@@ -24,8 +22,7 @@ Public Class Sonyu_moji_font
         Me.Cursor = Cursors.WaitCursor
 
         Dim icol As New System.Drawing.Text.InstalledFontCollection
-        Dim family_list As FontFamily() = icol.Families
-        For Each family As FontFamily In family_list
+        For Each family As FontFamily In icol.Families
             shiyofont.Items.Add(family.Name)
         Next
         icol.Dispose()

@@ -4,9 +4,7 @@ Public Class Sonyu_moji_italic
 
         ' Empty text still inserts an empty <i></i> pair, replacing any selection in the main
         ' editor.
-        Dim emptext As String = "<i>" + hyoji.Text + "</i>"
-
-        main.TextBox1.SelectedText = emptext.ToString
+        main.TextBox1.SelectedText = "<i>" + hyoji.Text + "</i>"
 
         main.TextBox1.Modified = True
 

@@ -2,9 +2,8 @@ Public Class Sonyu_moji_kasen
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim kasen As String = "<u>" & hyoji.Text & "</u>"
         ' Replaces any selected text in the editor, or inserts at the caret.
-        main.TextBox1.SelectedText = kasen.ToString
+        main.TextBox1.SelectedText = "<u>" & hyoji.Text & "</u>"
         main.henkozumi.Visible = True
         main.TextBox1.Modified = True
         Me.Close()

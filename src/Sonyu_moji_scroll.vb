@@ -1,6 +1,5 @@
 Public Class Sonyu_moji_scroll
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim hyouji As String
         Dim houkou As String
         Dim ugokikata As String
         ' ugokikata1 and houkou1 start checked, and each set shares one group box, so one branch
@@ -23,10 +22,9 @@ Public Class Sonyu_moji_scroll
         End If
         ' Chr(34) supplies the quotes; the defaults give behavior="scroll" direction="left"
         ' loop="0".
-        hyouji = "<marquee behavior=" & Chr(34) & ugokikata & Chr(34) & _
+        main.TextBox1.SelectedText = "<marquee behavior=" & Chr(34) & ugokikata & Chr(34) & _
         " direction=" & Chr(34) & houkou & Chr(34) & " loop=" & Chr(34) & _
         Me.kaisu.Value & Chr(34) & ">" & Me.hyoji.Text & "</marquee>"
-        main.TextBox1.SelectedText = hyouji.ToString
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

@@ -3,9 +3,8 @@ Public Class Sonyu_moji_tenmetsu
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' Empty input still inserts "<blink></blink>" at the caret or over the selection.
-        Dim msg As String = "<blink>" & hyoji.Text & "</blink>"
         ' 選択されている場所と入れ替える
-        main.TextBox1.SelectedText = msg.ToString
+        main.TextBox1.SelectedText = "<blink>" & hyoji.Text & "</blink>"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

@@ -11,9 +11,8 @@ Public Class Sonyu_moji_tohaba
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Empty input still inserts "<tt></tt>".
-        Dim msg As String = "<tt>" & hyoji.Text & "</tt>"
         ' 選択されている場所と入れ替える
-        main.TextBox1.SelectedText = msg.ToString
+        main.TextBox1.SelectedText = "<tt>" & hyoji.Text & "</tt>"
         ' Set after the insertion so the main document counts as changed.
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

@@ -18,11 +18,9 @@ Public Class Sonyu_object_button
             button_shurui = "button"
         End If
 
-        Dim kekka As String = "<button type=""" & button_shurui & """ name=""" & Me.namae.Text & """ value=""" & Me.data.Text & """>" & Me.hyoki.Text & "</button>"
-
         ' SelectedText replaces any selected text, or inserts at the caret when nothing is
         ' selected.
-        main.TextBox1.SelectedText = kekka.ToString
+        main.TextBox1.SelectedText = "<button type=""" & button_shurui & """ name=""" & Me.namae.Text & """ value=""" & Me.data.Text & """>" & Me.hyoki.Text & "</button>"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Close()

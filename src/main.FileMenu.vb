@@ -23,7 +23,7 @@ Partial Public Class main
             ' Unsaved changes are offered for saving before a page replaces them, as New and Open
             ' do. Cancel, or a save that did not happen, leaves them in the editor.
             If TextBox1.Modified = True AndAlso (ext = ".html" OrElse ext = ".htm") Then
-                Dim result As DialogResult = MessageBox.Show("" & filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim result As DialogResult = MessageBox.Show(filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If result = System.Windows.Forms.DialogResult.Yes Then 上書き保存SToolStripMenuItem1_Click(sender, e)
                 If result = System.Windows.Forms.DialogResult.Cancel OrElse (result = System.Windows.Forms.DialogResult.Yes AndAlso TextBox1.Modified = True) Then
                     sr.Close()
@@ -58,7 +58,7 @@ Partial Public Class main
             If TextBox1.Modified = True Then
                 ' Yes saves before clearing, No discards, and Cancel leaves the text, title and
                 ' modified flag untouched.
-                Dim result As DialogResult = MessageBox.Show("" & filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim result As DialogResult = MessageBox.Show(filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If result = System.Windows.Forms.DialogResult.Yes Then
                     ' "無題" is the sentinel for a document that has never been saved. Any other title
                     ' is treated as a writable path.
@@ -178,7 +178,7 @@ Partial Public Class main
     Private Sub 開くOToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 開くOToolStripMenuItem1.Click
         Try
             If TextBox1.Modified = True Then
-                Dim result As DialogResult = MessageBox.Show("" & filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim result As DialogResult = MessageBox.Show(filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If result = System.Windows.Forms.DialogResult.Yes Then
                     ' For a named file, the pending changes are saved in place first, and only then is
                     ' another file offered for opening.

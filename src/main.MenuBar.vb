@@ -9,7 +9,7 @@ Partial Public Class main
             ' Only a user edit or an explicit assignment of True sets Modified. Unchanged text skips
             ' the prompt and clears the editor directly.
             If TextBox1.Modified = True Then
-                Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim n As DialogResult = MessageBox.Show(Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If n = DialogResult.Yes Then
                     If Me.filetitle.Text <> "無題" Then
                         Dim writer As IO.StreamWriter
@@ -274,7 +274,7 @@ Partial Public Class main
             ' End stops the process immediately once the temp file is removed. On Cancel, or when
             ' the save dialog is declined, the method just returns and the editor stays open.
             If TextBox1.Modified = True Then
-                Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim n As DialogResult = MessageBox.Show(Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If n = DialogResult.Yes Then
                     saving = True
                     If Me.filetitle.Text <> "無題" Then
@@ -341,7 +341,7 @@ Partial Public Class main
             ' Same decision tree as the exit menu, but a declined dialog must set e.Cancel, or the
             ' form would close anyway.
             If TextBox1.Modified = True Then
-                Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim n As DialogResult = MessageBox.Show(Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 If n = DialogResult.Yes Then
                     saving = True
                     ' Saving in place does not call End. The handler returns and the form finishes
@@ -444,9 +444,7 @@ Partial Public Class main
     End Sub
 
     Private Sub 強制改行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim kk As String
-        kk = "<br>"
-        Me.TextBox1.SelectedText = kk.ToString
+        Me.TextBox1.SelectedText = "<br>"
         Me.TextBox1.Modified = True
     End Sub
 
@@ -483,7 +481,7 @@ Partial Public Class main
     Private Sub 開くOToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くOToolStripButton.Click
         Try
             If TextBox1.Modified = True Then
-                Dim n As DialogResult = MessageBox.Show("" & Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+                Dim n As DialogResult = MessageBox.Show(Me.filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 ' For a document that already has a path, the text is saved in place before the open
                 ' dialog is offered.
                 If n = DialogResult.Yes Then
@@ -685,7 +683,7 @@ Partial Public Class main
         Catch ex As Exception
             'エラー画面を表示
             Dim mySubDir As String = Directory.GetCurrentDirectory
-            MessageBox.Show("" & mySubDir + "\temp\temp.htmlの作成に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(mySubDir + "\temp\temp.htmlの作成に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -696,13 +694,11 @@ Partial Public Class main
     End Sub
 
     Private Sub HTML文章の要素ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTML文章の要素ToolStripMenuItem.Click
-        Dim temp As String
         ' The inserted block is eight lines, with empty lines inside head and body, and has no
         ' trailing line break. Text after the caret therefore continues on the </html> line.
-        temp = "<html>" & vbCrLf & "<head>" & vbCrLf & vbCrLf & "</head>" & vbCrLf & "<body>" & vbCrLf & vbCrLf & "</body>" & vbCrLf & "</html>"
         ' Assigning SelectedText replaces the current selection, or inserts at the caret when
         ' nothing is selected.
-        Me.TextBox1.SelectedText = temp.ToString
+        Me.TextBox1.SelectedText = "<html>" & vbCrLf & "<head>" & vbCrLf & vbCrLf & "</head>" & vbCrLf & "<body>" & vbCrLf & vbCrLf & "</body>" & vbCrLf & "</html>"
         ' Modified and the marker are set explicitly, so the unsaved-changes prompt covers markup
         ' inserted from the menu.
         Me.TextBox1.Modified = True
@@ -717,16 +713,14 @@ Partial Public Class main
     End Sub
 
     Private Sub 横罫線ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 横罫線ToolStripMenuItem1.Click
-        Dim temp = "<hr>"
         ' Modified is set so the inserted rule counts as an unsaved change.
-        Me.TextBox1.SelectedText = temp.ToString
+        Me.TextBox1.SelectedText = "<hr>"
         Me.TextBox1.Modified = True
         Me.henkozumi.Visible = True
     End Sub
 
     Private Sub 強制改行ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 強制改行ToolStripMenuItem1.Click
-        Dim temp = "<br>"
-        Me.TextBox1.SelectedText = temp.ToString
+        Me.TextBox1.SelectedText = "<br>"
         Me.TextBox1.Modified = True
         Me.henkozumi.Visible = True
     End Sub
@@ -801,11 +795,9 @@ Partial Public Class main
     End Sub
 
     Private Sub スクリプトToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles スクリプトToolStripMenuItem.Click
-        Dim temp As String
         ' The inserted script block is three lines with an empty middle line for the code, and it
         ' ends without a line break.
-        temp = "<script>" & vbCrLf & vbCrLf & "</script>"
-        Me.TextBox1.SelectedText = temp.ToString
+        Me.TextBox1.SelectedText = "<script>" & vbCrLf & vbCrLf & "</script>"
         Me.TextBox1.Modified = True
         Me.henkozumi.Visible = True
     End Sub

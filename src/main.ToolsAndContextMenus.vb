@@ -317,7 +317,7 @@ Partial Public Class main
                 TextBox1.Text = TextBox1.Text.Replace(StrFind, strReplace)
                 ' Replacing Text moves the caret. Putting it back at 0 lets ScrollToCaret bring
                 ' the top of the page into view.
-                TextBox1.[Select](0, 0)
+                TextBox1.Select(0, 0)
                 TextBox1.ScrollToCaret()
                 ' The text was replaced in code rather than typed, so the edited flag and the 変更済み
                 ' indicator are set by hand.
@@ -331,10 +331,9 @@ Partial Public Class main
     Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
         ' Lines are joined with vbCrLf, the break a Windows TextBox expects. The empty lines
         ' inside head and body leave room to type.
-        Dim namae As String = "<html>" & vbCrLf & "<head>" & vbCrLf & vbCrLf & "</head>" & vbCrLf & "<body>" & vbCrLf & vbCrLf & "</body>" & vbCrLf & "</html>"
         ' Assigning SelectedText replaces the current selection, or inserts at the caret when
         ' nothing is selected.
-        TextBox1.SelectedText = namae.ToString
+        TextBox1.SelectedText = "<html>" & vbCrLf & "<head>" & vbCrLf & vbCrLf & "</head>" & vbCrLf & "<body>" & vbCrLf & vbCrLf & "</body>" & vbCrLf & "</html>"
         TextBox1.Modified = True
         henkozumi.Visible = True
     End Sub
@@ -353,15 +352,13 @@ Partial Public Class main
 
 
     Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
-        Dim namae As String = "<hr>"
-        TextBox1.SelectedText = namae.ToString
+        TextBox1.SelectedText = "<hr>"
         TextBox1.Modified = True
         henkozumi.Visible = True
     End Sub
 
     Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
-        Dim namae As String = "<br>"
-        TextBox1.SelectedText = namae.ToString
+        TextBox1.SelectedText = "<br>"
         TextBox1.Modified = True
         henkozumi.Visible = True
     End Sub
@@ -504,8 +501,7 @@ Partial Public Class main
     End Sub
 
     Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem60.Click
-        Dim namae As String = "<script>" & vbCrLf & vbCrLf & "</script>"
-        TextBox1.SelectedText = namae.ToString
+        TextBox1.SelectedText = "<script>" & vbCrLf & vbCrLf & "</script>"
         TextBox1.Modified = True
         henkozumi.Visible = True
     End Sub
@@ -606,7 +602,7 @@ Partial Public Class main
             ' The path is read again because the variable from the Try block is out of scope here.
             ' Any exception in the Try block lands here, the launch included.
             Dim dirName As String = System.IO.Directory.GetCurrentDirectory()
-            MessageBox.Show("" & dirName & "\temp\temp.htmlの作成に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(dirName & "\temp\temp.htmlの作成に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -669,10 +665,8 @@ Partial Public Class main
         ' directory. Otherwise the built-in dialog opens modally.
         If 外部アプリケーションとして起動するToolStripMenuItem.CheckState = Windows.Forms.CheckState.Checked Then
             Try
-                'プロセスオブジェクトの初期化
-                Dim pps As Process
                 '外部プログラムの実行
-                pps = Process.Start("ブラウザーの痕跡削除.exe")
+                Process.Start("ブラウザーの痕跡削除.exe")
             Catch ex As Exception
                 MessageBox.Show("ブラウザーの痕跡削除.exe""の起動に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -690,10 +684,8 @@ Partial Public Class main
         ' Same choice as above: separate program when checked, built-in dialog otherwise.
         If 外部アプリケーションとして起動するToolStripMenuItem.CheckState = Windows.Forms.CheckState.Checked Then
             Try
-                'プロセスオブジェクトの初期化
-                Dim pps As Process
                 '外部プログラムの実行
-                pps = Process.Start("らくらくHTA変換.exe")
+                Process.Start("らくらくHTA変換.exe")
             Catch ex As Exception
                 MessageBox.Show("らくらくHTA変換.exe""の起動に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

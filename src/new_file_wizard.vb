@@ -36,7 +36,7 @@ Public Class new_file_wizard
                 use_template_listbox.Items.AddRange(files)
             Catch ex As Exception
                 Dim currentDirectory As String = IO.Directory.GetCurrentDirectory
-                MessageBox.Show("" & currentDirectory & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
+                MessageBox.Show(currentDirectory & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
                  "このページを飛ばします。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' If the template folder can't be listed, this jumps into the step-2 branch, going
                 ' straight on to the title step.
@@ -74,9 +74,7 @@ pagetobi:
                 st.Close()
             End If
 
-            Dim use_a_template As String
-            use_a_template = use_template_listbox.SelectedItem
-            If use_a_template = "" Then
+            If use_template = "" Then
                 file_textbox.Text = "<html>" + vbNewLine + "<head>" + vbNewLine + "<title>" + title_inputbox.Text + "</title>" + vbNewLine + "</head>" + vbNewLine + "<body>" + vbNewLine + vbNewLine + vbNewLine + vbNewLine + "</body>" + vbNewLine + "</html>"
 
             Else
@@ -155,7 +153,7 @@ pagetobi:
                 use_template_listbox.Items.AddRange(files)
             Catch ex As Exception
                 Dim currentDirectory As String = IO.Directory.GetCurrentDirectory
-                MessageBox.Show("" & currentDirectory & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
+                MessageBox.Show(currentDirectory & "\template\が見つかりません。" + vbNewLine + vbNewLine + _
                  "このページを飛ばします。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' On failure, going back skips step 2 and lands on step 1.
                 GoTo tobi3

@@ -199,7 +199,7 @@ Public Class Optio
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' With nothing checked, only an error is shown and nothing runs.
-        If koumoku.CheckedItems.Count.ToString = 0 Then
+        If koumoku.CheckedItems.Count = 0 Then
             MessageBox.Show("削除する項目が選択されていません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Dim result As DialogResult = MessageBox.Show("選択されている項目を削除しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)

@@ -21,10 +21,9 @@ Public Class sauce
             url.Focus()
         Else
             Try
-                Dim source, siteUrl As String
-                siteUrl = url.Text
+                Dim source As String
                 ' The client and its stream are released when the read fails too.
-                Using myWC As New System.Net.WebClient(), stream As IO.Stream = myWC.OpenRead(siteUrl)
+                Using myWC As New System.Net.WebClient(), stream As IO.Stream = myWC.OpenRead(url.Text)
                     ' encode.Text can also be typed by hand; an unknown encoding name makes
                     ' GetEncoding throw, and that is reported as a failed fetch.
                     Dim reader As New IO.StreamReader(stream, System.Text.Encoding.GetEncoding(encode.Text))
@@ -40,8 +39,7 @@ Public Class sauce
                 If haki.Checked = True Then
                     main.TextBox1.Text = source
                 Else
-                    Dim insert_string As String = source
-                    main.TextBox1.SelectedText = insert_string.ToString()
+                    main.TextBox1.SelectedText = source
                 End If
 
                 main.TextBox1.Modified = True

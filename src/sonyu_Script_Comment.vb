@@ -2,9 +2,7 @@ Public Class Sonyu_Script_Comment
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Adds only the // marker; no line break follows the text.
-        Dim target As String = ("//" & TextBox1.Text)
-
-        main.TextBox1.SelectedText = target.ToString()
+        main.TextBox1.SelectedText = "//" & TextBox1.Text
 
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

@@ -2,10 +2,8 @@ Public Class Sonyu_object_radio
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim target As String = ("<input type=""radio"" name=""" & namae.Text & """ value=""" & data.Text & """>" & hyoki.Text & "")
-
         ' Assigning SelectedText replaces the current selection, or inserts at the caret if none.
-        main.TextBox1.SelectedText = target.ToString()
+        main.TextBox1.SelectedText = "<input type=""radio"" name=""" & namae.Text & """ value=""" & data.Text & """>" & hyoki.Text
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

@@ -10,7 +10,7 @@ Public Class template
             ListBox1.Items.AddRange(strFiles)
         Catch ex As Exception
             Dim dirpath = IO.Directory.GetCurrentDirectory
-            MessageBox.Show("" & dirpath & "\template\が見つかりません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(dirpath & "\template\が見つかりません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
         End Try
 
@@ -43,7 +43,7 @@ Public Class template
         ' With no selection GetFileName returns Nothing, which VB compares equal to an empty
         ' string, so both buttons are disabled.
         Dim selectedName = System.IO.Path.GetFileName(ListBox1.SelectedItem)
-        filename.Text = "" & selectedName & "が選択されています。"
+        filename.Text = selectedName & "が選択されています。"
         If selectedName = "" Then
             Button3.Enabled = False
             Button1.Enabled = False
@@ -56,7 +56,7 @@ Public Class template
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
-            If MessageBox.Show("" & ListBox1.SelectedItem & "を削除しますか？" & vbCrLf & "削除すると一切復元は行えません。", "HTMLTAG EDITOR", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
+            If MessageBox.Show(ListBox1.SelectedItem & "を削除しますか？" & vbCrLf & "削除すると一切復元は行えません。", "HTMLTAG EDITOR", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
                 ' The file is deleted before the list entry is removed, so a failed delete leaves
                 ' the template listed.
                 IO.File.Delete(ListBox1.SelectedItem)

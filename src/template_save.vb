@@ -10,7 +10,7 @@ Public Class template_save
             Try
                 Dim strFilePath As String = IO.Directory.GetCurrentDirectory
                 ' 書き込むファイルが既に存在している場合は、上書きする
-                Dim writer As New System.IO.StreamWriter("" & strFilePath & "\template\" & TextBox1.Text & ".tem", False, System.Text.Encoding.GetEncoding("shift_jis"))
+                Dim writer As New System.IO.StreamWriter(strFilePath & "\template\" & TextBox1.Text & ".tem", False, System.Text.Encoding.GetEncoding("shift_jis"))
                 writer.Write(My.Forms.main.TextBox1.Text)
                 writer.Close()
                 Me.Close()
