@@ -29,7 +29,7 @@ Public Class Sonyu_img
         'link+hyoji
         ' Both values go in as typed, so a.png and cat give <img src="a.png" alt="cat">.
         '挿入処理
-        main.TextBox1.SelectedText = "<img src=" + Chr(34) + link.Text + Chr(34) + " alt=" + Chr(34) + hyoji.Text + Chr(34) + ">"
+        main.TextBox1.SelectedText = "<img src=" + ControlChars.Quote + link.Text + ControlChars.Quote + " alt=" + ControlChars.Quote + hyoji.Text + ControlChars.Quote + ">"
         '変更ありマーク処理
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True

@@ -21,7 +21,7 @@ Public Class Sonyu_link
 
         ' For example, link a.html and text Top give <a href="a.html">Top</a>; empty text gives a
         ' link with nothing to click.
-        main.TextBox1.SelectedText = "<a href=" + Chr(34) + link.Text + Chr(34) + ">" + hyoji.Text + "</a>"
+        main.TextBox1.SelectedText = "<a href=" + ControlChars.Quote + link.Text + ControlChars.Quote + ">" + hyoji.Text + "</a>"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

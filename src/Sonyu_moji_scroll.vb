@@ -20,11 +20,11 @@ Public Class Sonyu_moji_scroll
         ElseIf Me.houkou4.Checked = True Then
             houkou = "down"
         End If
-        ' Chr(34) supplies the quotes; the defaults give behavior="scroll" direction="left"
-        ' loop="0".
-        main.TextBox1.SelectedText = "<marquee behavior=" & Chr(34) & ugokikata & Chr(34) & _
-        " direction=" & Chr(34) & houkou & Chr(34) & " loop=" & Chr(34) & _
-        Me.kaisu.Value & Chr(34) & ">" & Me.hyoji.Text & "</marquee>"
+        ' ControlChars.Quote supplies the quotes; the defaults give behavior="scroll"
+        ' direction="left" loop="0".
+        main.TextBox1.SelectedText = "<marquee behavior=" & ControlChars.Quote & ugokikata & ControlChars.Quote & _
+        " direction=" & ControlChars.Quote & houkou & ControlChars.Quote & " loop=" & ControlChars.Quote & _
+        Me.kaisu.Value & ControlChars.Quote & ">" & Me.hyoji.Text & "</marquee>"
         main.TextBox1.Modified = True
         main.henkozumi.Visible = True
         Me.Close()

@@ -3,7 +3,6 @@
 Public Class Time_Stamp_Setting
     ' タイムスタンプの設定
 
-    ' [Load event]
     Private Sub Time_Stamp_Setting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This text is the path that both buttons pass to SetCreationTime and SetLastWriteTime.
         file.Text = main.filetitle.Text
@@ -16,7 +15,6 @@ Public Class Time_Stamp_Setting
         End If
     End Sub
 
-    ' [Click event]
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' 作成日時の設定
         Try
@@ -27,7 +25,6 @@ Public Class Time_Stamp_Setting
         End Try
     End Sub
 
-    ' [Click event]
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' 更新日時の設定
         Try
@@ -37,7 +34,6 @@ Public Class Time_Stamp_Setting
         End Try
     End Sub
 
-    ' [Click event]
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' 閉じる
         Me.Close()

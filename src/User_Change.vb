@@ -3,12 +3,10 @@
 Public Class User_Change
     ' 使用者の設定ダイアログ
 
-    ' [Load event]
     Private Sub User_Change_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         User_Name.Text = My.Settings.使用者
     End Sub
 
-    ' [Click event]
     Private Sub ok_Click(sender As Object, e As EventArgs) Handles ok.Click
         ' The wait cursor covers Save writing the settings. The OK button's DialogResult then
         ' closes the dialog.

@@ -3,7 +3,6 @@ Imports System.ComponentModel
 Partial Public Class main
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
     Public StrFind As String = ""
     Dim strReplace As String = ""
 

@@ -191,7 +191,7 @@ Public Class Optio
         If IsUserAnAdmin() = True Then
             'OK
         Else
-            MessageBox.Show("この機能を使用するには管理者としてログインする必要があります。" & Chr(13) & Chr(10) & "現在使用しているユーザーではこの機能は使用できません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("この機能を使用するには管理者としてログインする必要があります。" & vbCrLf & "現在使用しているユーザーではこの機能は使用できません。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             TabControl1.SelectedTab = TabPage1
         End If
