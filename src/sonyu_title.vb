@@ -1,6 +1,6 @@
 Public Class Sonyu_title
     Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.DialogResult = System.Windows.Forms.DialogResult.CANCEL
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
 
