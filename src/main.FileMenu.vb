@@ -53,7 +53,7 @@ Partial Public Class main
         End Try
     End Sub
 
-    Private Sub 新規作成NToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 新規作成NToolStripMenuItem1.Click
+    Private Sub 新規作成NToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 新規作成NToolStripMenuItem1.Click, 新規作成NToolStripButton.Click
         Try
             If TextBox1.Modified = True Then
                 ' Yes saves before clearing, No discards, and Cancel leaves the text, title and
@@ -142,7 +142,7 @@ Partial Public Class main
         End Try
     End Sub
 
-    Private Sub 上書き保存SToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 上書き保存SToolStripMenuItem1.Click
+    Private Sub 上書き保存SToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 上書き保存SToolStripMenuItem1.Click, 上書き保存SToolStripButton.Click
         Try
 
             ' An untitled document has no path to overwrite, so saving falls back to the same
@@ -175,7 +175,7 @@ Partial Public Class main
         End Try
     End Sub
 
-    Private Sub 開くOToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 開くOToolStripMenuItem1.Click
+    Private Sub 開くOToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 開くOToolStripMenuItem1.Click, 開くOToolStripButton.Click
         Try
             If TextBox1.Modified = True Then
                 Dim result As DialogResult = MessageBox.Show(filetitle.Text & "の内容は変更されています。" & vbCr & vbCr & "変更を保存しますか？", "HTMLTAG EDITOR", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)

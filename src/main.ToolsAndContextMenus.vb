@@ -58,19 +58,14 @@ Partial Public Class main
             btn = 1
         End If
 
-        ' With no tool registered, all five items are hidden and reset to the 未登録 caption, and
-        ' only the mitorok entry is shown.
+        ' With no tool registered, all five items stay hidden and are reset to the 未登録 caption,
+        ' and only the mitorok entry is shown.
         If btn = 0 Then
             tool1.Text = "未登録"
             tool2.Text = "未登録"
             tool3.Text = "未登録"
             tool4.Text = "未登録"
             tool5.Text = "未登録"
-            tool1.Visible = False
-            tool2.Visible = False
-            tool3.Visible = False
-            tool4.Visible = False
-            tool5.Visible = False
             mitorok.Visible = True
         End If
 

@@ -31,7 +31,6 @@ Public Class sauce
                     source = reader.ReadToEnd()
 
                     reader.Close()
-                    stream.Close()
                 End Using
 
                 ' When checked, the page replaces the whole document; otherwise it replaces the

@@ -21,7 +21,7 @@ Public Class template
 
         Cursor = Cursors.Default
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, ListBox1.DoubleClick
         Try
             Dim templateText As String
             ' Reads as Shift-JIS, the same encoding template_save writes with. With nothing
@@ -68,21 +68,6 @@ Public Class template
         Catch ex2 As IO.IOException
             MessageBox.Show("削除に失敗しました。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
-        Try
-            Dim templateText As String
-            Dim Reader As New System.IO.StreamReader(ListBox1.SelectedItem.ToString, System.Text.Encoding.GetEncoding("shift_jis"))
-            templateText = Reader.ReadToEnd
-            My.Forms.main.TextBox1.Modified = True
-            My.Forms.main.henkozumi.Visible = True
-            My.Forms.main.TextBox1.Text = templateText
-            Reader.Close()
-            Me.Close()
-        Catch ex As Exception
-            If ListBox1.SelectedItem IsNot Nothing Then MessageBox.Show("テンプレートを開けませんでした。", "HTMLTAG EDITOR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
